@@ -1,0 +1,4 @@
+Partial Public Class frmAlerts
+    Inherits System.Windows.Forms.Form
+
+End Class
