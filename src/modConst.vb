@@ -134,3 +134,53 @@ Public Interface IConfigFile
     Function GetAll() As ConfigList
     Function WriteAll(ByVal configList As ConfigList, ByVal clearFile As Boolean) As Boolean
 End Interface
+
+''' <summary>
+''' Walks a ConfigList from before its first item. The Section, Key, KeyId and Value properties read
+''' the current item.
+''' </summary>
+Public Class IConfigListEnumerator
+
+    Private m_List As ConfigList
+    Private m_Index As Integer = -1
+
+    Public Sub New(ByVal list As ConfigList)
+        m_List = list
+    End Sub
+
+    Public Function MoveNext() As Boolean
+        m_Index += 1
+        Return m_Index < m_List.Count
+    End Function
+
+    Public ReadOnly Property Current() As Object
+        Get
+            Return m_List(m_Index)
+        End Get
+    End Property
+
+    Public ReadOnly Property Section() As String
+        Get
+            Return m_List(m_Index).Section
+        End Get
+    End Property
+
+    Public ReadOnly Property Key() As String
+        Get
+            Return m_List(m_Index).Key
+        End Get
+    End Property
+
+    Public ReadOnly Property KeyId() As Integer
+        Get
+            Return m_List(m_Index).KeyId
+        End Get
+    End Property
+
+    Public ReadOnly Property Value() As Object
+        Get
+            Return m_List(m_Index).Value
+        End Get
+    End Property
+
+End Class

@@ -6,6 +6,26 @@ Option Explicit On
 ''' </summary>
 Public Module modForms
     ''' <summary>
+    ''' Slot numbers of frmForm, as LoadForms fills it.
+    ''' </summary>
+    Public Enum myForm
+        frmMain = 1
+        frmPat = 2
+        frmDoc = 3
+        frmPhar = 4
+        frmPresc = 5
+        frmDocVis = 6
+        frmConsump = 7
+        frmReminders = 8
+        frmInsur = 9
+        frmTools = 10
+    End Enum
+
+    Public Enum FORMS
+        PRINT_PREVIEW = 15
+    End Enum
+
+    ''' <summary>
     ''' Upper bound 20 gives 21 slots, and LoadForms fills 0 to 19. Other code reaches windows by
     ''' slot number (14 alerts, 15 print preview), so the slot numbers must stay fixed.
     ''' </summary>

@@ -1,0 +1,9 @@
+Public Class frmJour
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Sub Reset_Data()
+    End Sub
+End Class

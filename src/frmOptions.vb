@@ -1,0 +1,7 @@
+Public Class frmOptions
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class

@@ -1,0 +1,7 @@
+Public Class frmTemplate
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class

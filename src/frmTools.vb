@@ -1,0 +1,7 @@
+Public Class frmTools
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class

@@ -1,0 +1,39 @@
+Public Class StartTests
+    Implements IDisposable
+
+    Public Sub New()
+        NewDataFile()
+        DemoStart = Now.Date
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In frmForm
+            If f IsNot Nothing Then f.Dispose()
+        Next
+    End Sub
+
+    Private Function ContinueFromTrial() As frmDemo
+        Dim demo As New frmDemo
+        demo.Show()
+        Assert.True(CType(Ctl(demo, "lnkContinue"), LinkLabel).Visible)
+        Click(Ctl(demo, "lnkContinue"))
+        Return demo
+    End Function
+
+    <Fact>
+    Public Sub Continue_WithEmptyDataFile_ShowsPatients()
+        Dim demo = ContinueFromTrial()
+        Assert.IsType(Of frmPat)(frmForm(2))
+        Assert.True(frmForm(2).Visible)
+        Assert.False(demo.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Continue_WithPatientAndDoctor_ShowsHome()
+        Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
+        Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr Who')")
+        ContinueFromTrial()
+        Assert.True(frmForm(1).Visible)
+        Assert.False(frmForm(2).Visible)
+    End Sub
+End Class
