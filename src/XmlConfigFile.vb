@@ -518,7 +518,7 @@ Public Class XmlConfigFile
             Dim tempAttribute As XmlAttribute
             For Each tempNode As XmlNode In keyList
                 'tempNode = key, search for the child with id attribute
-                tempAttribute = tempNode.Attributes.Item("id")
+                tempAttribute = tempNode.Attributes("id")
 
                 If Not (tempAttribute Is Nothing) Then
                     If tempAttribute.InnerText = id Then
