@@ -1,15 +1,8 @@
 Public Class StartTests
-    Implements IDisposable
+    Inherits DataFileTest
 
     Public Sub New()
-        NewDataFile()
         DemoStart = Now.Date
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In frmForm
-            If f IsNot Nothing Then f.Dispose()
-        Next
     End Sub
 
     Private Function ContinueFromTrial() As frmDemo

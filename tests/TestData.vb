@@ -53,3 +53,29 @@ Module TestData
         Return form.Controls.Find(name, True)(0)
     End Function
 End Module
+
+''' <summary>
+''' Each test gets a fresh data file; the windows it opened are disposed afterwards.
+''' </summary>
+Public MustInherit Class DataFileTest
+    Implements IDisposable
+
+    Public Sub New()
+        NewDataFile()
+    End Sub
+
+    ''' <summary>
+    ''' Fills frmForm as the trial window's continue link does, then opens slot n as the menus do.
+    ''' </summary>
+    Protected Function Open(ByVal n As Integer) As Form
+        If frmForm(1) Is Nothing OrElse frmForm(1).IsDisposed Then LoadForms()
+        hideShowForm(frmForm(1), frmForm(n), 0, 0)
+        Return frmForm(n)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In frmForm
+            If f IsNot Nothing Then f.Dispose()
+        Next
+    End Sub
+End Class
