@@ -73,4 +73,34 @@ Public Class DoctorPharmacyTests
         Click(frm.lnkDelete)
         Assert.StartsWith("Status: An error occured - ", frm.lblStatus.Text)
     End Sub
+
+    <Fact>
+    Public Sub Pharmacies_UpdateOnEmptyList_StoresAndListsThePharmacy()
+        Dim frm As frmPhar = Open(4)
+        Assert.False(frm.cmbPharmacies.Enabled)
+        frm.txtPharmacyName.Text = "Corner Drugs"
+        frm.txtPharmacyPhone.Text = "555"
+        Click(frm.lnkUpdate)
+        Assert.Equal("Status: My Pharmacy was successfully added!", frm.lblStatus.Text)
+        Assert.Equal("Corner Drugs|555", Column("SELECT Pharmacy_Name || '|' || Pharmacy_Phone FROM Pharmacies"))
+        Assert.True(frm.cmbPharmacies.Enabled)
+        Assert.Equal("Corner Drugs", frm.cmbPharmacies.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Pharmacies_EditAndDelete_ActOnTheChosenPharmacy()
+        Sql("INSERT INTO Pharmacies (Pharmacy_Name, Pharmacy_Phone) VALUES ('P A', '1'), ('P B', '2')")
+        Dim frm As frmPhar = Open(4)
+        frm.cmbPharmacies.SelectedIndex = 1
+        Assert.Equal("2", frm.txtPharmacyPhone.Text)
+        frm.txtPharmacyName.Text = "P C"
+        Click(frm.lnkUpdate)
+        Assert.Equal("Status: My Pharmacy was successfully updated!", frm.lblStatus.Text)
+        Assert.Equal("P A|1,P C|2", Column("SELECT Pharmacy_Name || '|' || Pharmacy_Phone FROM Pharmacies ORDER BY Pharmacy_ID"))
+        frm.cmbPharmacies.SelectedIndex = 1
+        Click(frm.lnkDelete)
+        Assert.Equal("Status: My Pharmacy was successfully deleted!", frm.lblStatus.Text)
+        Assert.Equal("P A", Column("SELECT Pharmacy_Name FROM Pharmacies"))
+        Assert.Equal(1, frm.cmbPharmacies.Items.Count)
+    End Sub
 End Class
