@@ -40,7 +40,6 @@ Public Class OptionsTests
     ''' </summary>
     <Fact>
     Public Sub Import_OlderDatabase_AddsPatientsDoctorsPrescriptionsAndPharmacy()
-        Sql("SELECT 1")
         Dim old As String = IO.Path.Combine(IO.Path.GetDirectoryName(DataFile), "Old.mdb")
         Using cn As New SqliteConnection("Data Source=" & old)
             cn.Open()
@@ -60,13 +59,14 @@ Public Class OptionsTests
         End Using
 
         Dim frm As frmOptions = Open(13)
+        ' The dialog is modal, so its file is set and FileOk raised as its Open button does.
         frm.dlgImport.FileName = old
         Raise(frm.dlgImport, "FileOk", New CancelEventArgs)
 
         Assert.Equal("Status: Imported Data Successfuly", frm.lblStatus.Text)
         Dim rx = Sql("SELECT Patient_FullName || ' ' || Prescription_Name FROM Prescriptions r JOIN Patients p ON p.Patient_ID = r.Patient_ID ORDER BY 1")
-        Assert.Equal({"Ann Lee Aspirin", "Bob Ray Zinc"}, {rx.Rows(0)(0), rx.Rows(1)(0)})
         Assert.Equal(2, rx.Rows.Count)
+        Assert.Equal({"Ann Lee Aspirin", "Bob Ray Zinc"}, {rx.Rows(0)(0), rx.Rows(1)(0)})
         Assert.Equal("Dr No Dr Who", Sql("SELECT group_concat(Doctor_FullName, ' ') FROM (SELECT Doctor_FullName FROM Doctors ORDER BY 1)").Rows(0)(0))
         Assert.Equal("Corner Drugs", Sql("SELECT group_concat(Pharmacy_Name) FROM Pharmacies").Rows(0)(0))
     End Sub
