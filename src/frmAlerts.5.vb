@@ -65,7 +65,7 @@ Partial Public Class frmAlerts
     Private Sub picMenuDoctorVisits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctorVisits.Click
         hideShowForm(Me, frmForm(6), 0, 0)
     End Sub
-    Private Sub picMenuConsumption_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click
+    Private Sub picMenuConsumption_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
         hideShowForm(Me, frmForm(7), 0, 0)
     End Sub
     Private Sub picMenuReminders_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click

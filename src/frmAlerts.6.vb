@@ -79,7 +79,7 @@ Partial Public Class frmAlerts
                     Dim Reminders As DataRow = muhDataSet.Tables("Reminders").Rows(0)
 
                     'Fill our labels
-                    Call Load_PatientsCombo(cmbPatients, Reminders("Patient_ID"))                       'Load patients combobox
+                    cmbPatients.SelectedIndex = Load_PatientsCombo(cmbPatients, Reminders("Patient_ID"))                    'Load patients combobox
                     lblPatient.Text = Get_PatientName(Reminders("Patient_ID") + 0) & ""                 'Get patien UI
 
                     Call Load_PrescriptionsCombo(cmbPrescription, Reminders("Patient_ID"), Reminders("Prescription_ID"))     'Load ddsplay of Prescriptions to be fulfiled to the current patient
