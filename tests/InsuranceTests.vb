@@ -1,0 +1,46 @@
+Public Class InsuranceTests
+    Inherits DataFileTest
+
+    Public Sub New()
+        Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
+    End Sub
+
+    Private Function Names() As String
+        Dim text = ""
+        For Each row As DataRow In Sql("SELECT Insurance_Name FROM Insurances WHERE Patient_ID = 1 ORDER BY Insurance_Name").Rows
+            text &= row(0) & ";"
+        Next
+        Return text
+    End Function
+
+    <Fact>
+    Public Sub AddEditDelete_ThroughTheLinks()
+        Dim f As frmIns = Open(9)
+        ' A patient without insurances opens ready to add one.
+        f.txtInsuranceName.Text = "Acme"
+        Click(f.lnkUpdate)
+        Click(f.lnkAdd)
+        f.txtInsuranceName.Text = "Beta"
+        Click(f.lnkUpdate)
+        Assert.Equal("Acme;Beta;", Names())
+
+        f.txtInsuranceName.Text = "Acme Plus"
+        Click(f.lnkUpdate)
+        Assert.Equal("Acme Plus;Beta;", Names())
+
+        Click(f.lnkDelete)
+        Assert.Equal("Beta;", Names())
+    End Sub
+
+    <Fact>
+    Public Sub Medicare_RelabelsTheInsuranceFields()
+        Sql("INSERT INTO Insurances (Patient_ID, Insurance_Name, Insurance_Primary, Insurance_Medicare, Insurance_Medicaid) VALUES (1, 'Medicare', 0, 1, 0)")
+        Dim f As frmIns = Open(9)
+        Assert.Equal({"Claim #", "PART A", "PART B"}, {f.lblContract.Text, f.lblGroup.Text, f.lblSubscriber.Text})
+        f.chkMedicaid.Checked = True
+        Assert.False(f.chkMedicare.Checked)
+        Assert.Equal("Claim #", f.lblContract.Text)
+        f.chkMedicaid.Checked = False
+        Assert.Equal({"Contract #", "Group #", "Subscriber #"}, {f.lblContract.Text, f.lblGroup.Text, f.lblSubscriber.Text})
+    End Sub
+End Class
