@@ -176,7 +176,7 @@ Public Class XmlConfigFile
 
         If onlyFirst Then
             configItem = keys.Item(0)
-            configList2.Add(key, configItem.InnerText)
+            configList2.Add(key, CObj(configItem.InnerText))
         Else
             For Each configItem In keys
                 ' A key with no id attribute is listed with id -1. A non-numeric id makes CInt
