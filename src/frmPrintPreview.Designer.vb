@@ -47,13 +47,12 @@
         Me.lnkPrint.BackColor = System.Drawing.Color.Transparent
         Me.lnkPrint.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lnkPrint.LinkColor = System.Drawing.Color.White
-        Me.lnkPrint.Location = New System.Drawing.Point(480, 24)
+        Me.lnkPrint.Location = New System.Drawing.Point(24, 24)
         Me.lnkPrint.Name = "lnkPrint"
         Me.lnkPrint.Size = New System.Drawing.Size(64, 23)
         Me.lnkPrint.TabIndex = 1
         Me.lnkPrint.TabStop = True
         Me.lnkPrint.Text = "Print"
-        Me.lnkPrint.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblStatus
         '

@@ -6,9 +6,10 @@ Public Class frmPrintPreview
 
     Private WithEvents PrintDoc As New PrintDocument
     ''' <summary>
-    ''' The part of the preview's text not yet printed.
+    ''' The preview's lines, and the next one to print.
     ''' </summary>
-    Private PrintText As String
+    Private PrintLines() As String
+    Private PrintLine As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -36,7 +37,8 @@ Public Class frmPrintPreview
     ''' </summary>
     Private Sub lnkPrint_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkPrint.LinkClicked
         Try
-            PrintText = rtfPrintPreview.Text
+            PrintLines = rtfPrintPreview.Lines
+            PrintLine = 0
             PrintDoc.Print()
             lblStatus.Text = "Status: My Print Out was successfully printed!"
         Catch ex As Exception
@@ -45,16 +47,20 @@ Public Class frmPrintPreview
     End Sub
 
     ''' <summary>
-    ''' Draws the whole lines that fit inside the margins and asks for another page while text is
-    ''' left.
+    ''' Draws as many lines as fit inside the margins and asks for another page while lines are left.
     ''' </summary>
     Private Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDoc.PrintPage
-        Dim chars As Integer
-        Dim lines As Integer
-        e.Graphics.MeasureString(PrintText, rtfPrintPreview.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
-        e.Graphics.DrawString(PrintText.Substring(0, chars), rtfPrintPreview.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
-        PrintText = PrintText.Substring(chars)
-        e.HasMorePages = PrintText.Length > 0
+        ' Mono's printer draws each hundredth of an inch as a point (1/72 inch) and keeps one Graphics
+        ' for every page; this scales it back once.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        Dim y As Single = e.MarginBounds.Top
+        Dim h As Single = rtfPrintPreview.Font.GetHeight(e.Graphics)
+        Do While PrintLine < PrintLines.Length And y + h <= e.MarginBounds.Bottom
+            e.Graphics.DrawString(PrintLines(PrintLine), rtfPrintPreview.Font, Brushes.Black, e.MarginBounds.Left, y)
+            y += h
+            PrintLine += 1
+        Loop
+        e.HasMorePages = PrintLine < PrintLines.Length
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked

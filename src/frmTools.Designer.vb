@@ -50,7 +50,7 @@
         Me.Label7.BackColor = System.Drawing.Color.Transparent
         Me.Label7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.Label7.Location = New System.Drawing.Point(168, 80)
+        Me.Label7.Location = New System.Drawing.Point(24, 80)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(100, 24)
         Me.Label7.TabIndex = 110
@@ -58,7 +58,7 @@
         '
         'cmbPatients
         '
-        Me.cmbPatients.Location = New System.Drawing.Point(168, 96)
+        Me.cmbPatients.Location = New System.Drawing.Point(24, 96)
         Me.cmbPatients.Name = "cmbPatients"
         Me.cmbPatients.Size = New System.Drawing.Size(192, 21)
         Me.cmbPatients.TabIndex = 0
@@ -69,7 +69,7 @@
         Me.Label1.BackColor = System.Drawing.Color.Transparent
         Me.Label1.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(168, 136)
+        Me.Label1.Location = New System.Drawing.Point(24, 136)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(176, 23)
         Me.Label1.TabIndex = 78
@@ -77,7 +77,7 @@
         '
         'dtmFrom
         '
-        Me.dtmFrom.Location = New System.Drawing.Point(168, 152)
+        Me.dtmFrom.Location = New System.Drawing.Point(24, 152)
         Me.dtmFrom.Name = "dtmFrom"
         Me.dtmFrom.TabIndex = 1
         '
@@ -86,7 +86,7 @@
         Me.Label2.BackColor = System.Drawing.Color.Transparent
         Me.Label2.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.White
-        Me.Label2.Location = New System.Drawing.Point(384, 136)
+        Me.Label2.Location = New System.Drawing.Point(240, 136)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(176, 23)
         Me.Label2.TabIndex = 79
@@ -94,7 +94,7 @@
         '
         'dtmTo
         '
-        Me.dtmTo.Location = New System.Drawing.Point(384, 152)
+        Me.dtmTo.Location = New System.Drawing.Point(240, 152)
         Me.dtmTo.Name = "dtmTo"
         Me.dtmTo.TabIndex = 2
         '
@@ -103,7 +103,7 @@
         Me.lnkReminderChecklist.BackColor = System.Drawing.Color.Transparent
         Me.lnkReminderChecklist.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lnkReminderChecklist.LinkColor = System.Drawing.Color.White
-        Me.lnkReminderChecklist.Location = New System.Drawing.Point(168, 200)
+        Me.lnkReminderChecklist.Location = New System.Drawing.Point(24, 200)
         Me.lnkReminderChecklist.Name = "lnkReminderChecklist"
         Me.lnkReminderChecklist.Size = New System.Drawing.Size(320, 23)
         Me.lnkReminderChecklist.TabIndex = 3
@@ -115,7 +115,7 @@
         Me.lnkFirstDocVisit.BackColor = System.Drawing.Color.Transparent
         Me.lnkFirstDocVisit.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lnkFirstDocVisit.LinkColor = System.Drawing.Color.White
-        Me.lnkFirstDocVisit.Location = New System.Drawing.Point(168, 240)
+        Me.lnkFirstDocVisit.Location = New System.Drawing.Point(24, 240)
         Me.lnkFirstDocVisit.Name = "lnkFirstDocVisit"
         Me.lnkFirstDocVisit.Size = New System.Drawing.Size(320, 23)
         Me.lnkFirstDocVisit.TabIndex = 4
@@ -127,7 +127,7 @@
         Me.lblStatus.BackColor = System.Drawing.Color.Transparent
         Me.lblStatus.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.lblStatus.Location = New System.Drawing.Point(168, 360)
+        Me.lblStatus.Location = New System.Drawing.Point(24, 360)
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.Size = New System.Drawing.Size(376, 16)
         Me.lblStatus.TabIndex = 111
