@@ -423,13 +423,13 @@ Public Class frmCons
                         End If
 
                         ' Must run after the hour block above, which would otherwise leave
-                        ' midnight showing as 0. Midnight is shown as 12, and because 0 is not
-                        ' above 12 the check below selects AM.
+                        ' midnight showing as 0. Midnight is shown as 12 with AM, noon as 12
+                        ' with PM.
                         If Currentdate.Hour = 0 Then
                             txtConsumptionHour.Text = "12"
                         End If
 
-                        If Currentdate.Hour > 12 Then
+                        If Currentdate.Hour >= 12 Then
                             cmbAMPM.SelectedIndex = 1
                         Else
                             cmbAMPM.SelectedIndex = 0

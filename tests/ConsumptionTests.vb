@@ -8,18 +8,19 @@ Public Class ConsumptionTests
         Dim f As frmCons = Open(7)
         Click(f.lnkAdd_Consumption)
         Assert.Equal("5 mg", f.txtConsumptionDosage.Text)
-        f.txtConsumptionHour.Text = "8"
+        f.txtConsumptionHour.Text = "12"
         f.txtConsumptionMinute.Text = "15"
-        f.cmbAMPM.SelectedIndex = 0
+        f.cmbAMPM.SelectedIndex = 1
         Click(f.lnkUpdate_Consumption)
         Assert.Equal("Status: My New Consumption was successfully added!", f.lblStatus.Text)
-        Assert.Equal({1, 1, Now.Date, Date.FromOADate(0).AddHours(8).AddMinutes(15), "5 mg", 1.0}, Sql("SELECT Patient_ID, Prescription_ID, Consumption_Date, Consumption_Time, Consumption_Dosage, Consumption_Quantity FROM Consumptions").Rows(0).ItemArray)
+        Assert.Equal({1, 1, Now.Date, Date.FromOADate(0).AddHours(12).AddMinutes(15), "5 mg", 1.0}, Sql("SELECT Patient_ID, Prescription_ID, Consumption_Date, Consumption_Time, Consumption_Dosage, Consumption_Quantity FROM Consumptions").Rows(0).ItemArray)
         Assert.Equal(1, f.lstConsumptions.Items.Count)
 
         f.txtConsumptionQuantity.Text = "2"
         Click(f.lnkUpdate_Consumption)
         Assert.Equal("Status: My Consumption was successfully updated!", f.lblStatus.Text)
-        Assert.Equal(2.0, Sql("SELECT Consumption_Quantity FROM Consumptions").Rows(0)(0))
+        ' The stored 12:15 PM comes back into the fields as PM, so editing keeps it.
+        Assert.Equal({2.0, Date.FromOADate(0).AddHours(12).AddMinutes(15)}, Sql("SELECT Consumption_Quantity, Consumption_Time FROM Consumptions").Rows(0).ItemArray)
 
         Click(f.lnkRemove_Consumption)
         Assert.Equal("Status: My Consumption was successfully deleted!", f.lblStatus.Text)
