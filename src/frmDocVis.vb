@@ -226,19 +226,19 @@ Public Class frmDocVis
                 ' it in the status line.
                 myrow("DoctorVisit_Time") = CDate(txtHour.Text & ":" & txtMinute.Text & " " & IIf(cmbAMPM.SelectedIndex = 0, "AM", "PM"))
                 myrow("DoctorVisit_Reminder") = chkRemidner.Checked
+                myrow("Doctor_ID") = cmbDoctors.SelectedValue + 0
                 lblStatus.Text = "Status: My Visitation was successfully updated!"
             Else
                 myrow = mydataset.Tables("Doctor_Visits").NewRow
                 myrow("DoctorVisit_Reason") = txtVisitation_Reason.Text & ""
                 myrow("DoctorVisit_Date") = Format(dtmVisitationDate.Value, "MM/dd/yyyy")
                 myrow("DoctorVisit_Time") = CDate(txtHour.Text & ":" & txtMinute.Text & " " & IIf(cmbAMPM.SelectedIndex = 0, "AM", "PM"))
-                ' Doctor_ID and Patient_ID are written only for a new row. An update keeps the
-                ' row's original doctor and patient even if the combos now show others.
+                ' Patient_ID is written only for a new row. An update keeps the row's original
+                ' patient even if the combo now shows another.
                 myrow("Doctor_ID") = cmbDoctors.SelectedValue + 0
                 myrow("Patient_ID") = cmbPatients.SelectedValue + 0
-                ' A new row always stores the reminder as on, whatever the box shows. lnkAdd_Visit
-                ' also ticks the box.
-                myrow("DoctorVisit_Reminder") = True
+                ' lnkAdd_Visit ticks the box, so a new row stores the reminder on unless it is unticked.
+                myrow("DoctorVisit_Reminder") = chkRemidner.Checked
                 mydataset.Tables("Doctor_Visits").Rows.Add(myrow)
                 lblStatus.Text = "Status: My Visitation was successfully added!"
             End If

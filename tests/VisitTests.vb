@@ -41,4 +41,20 @@ Public Class VisitTests
         Click(f.lnkShowNew)
         Assert.Equal(1, f.lstVisitations.Items.Count)
     End Sub
+
+    <Fact>
+    Public Sub NewVisitUnticked_HasNoReminder_AndUpdateStoresTheChosenDoctor()
+        Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr Cole')")
+        Dim f As frmDocVis = Open(6)
+        Click(f.lnkAdd_Visit)
+        f.cmbDoctors.SelectedValue = 1L
+        f.chkRemidner.Checked = False
+        Click(f.lnkUpdate_Visit)
+        Assert.False(CBool(Sql("SELECT DoctorVisit_Reminder FROM Doctor_Visits").Rows(0)(0)))
+
+        f.cmbDoctors.SelectedValue = 2L
+        Click(f.lnkUpdate_Visit)
+        Assert.Equal(2, CInt(Sql("SELECT Doctor_ID FROM Doctor_Visits").Rows(0)(0)))
+        Assert.StartsWith("Dr Cole", f.lstVisitations.Items(0).ToString)
+    End Sub
 End Class
