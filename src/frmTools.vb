@@ -17,9 +17,20 @@ Public Class frmTools
 
     Private Sub frmTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Load_PatientsCombo(cmbPatients, -1)
             dtmFrom.Value = Now.Date
             dtmTo.Value = Now.Date.AddDays(7)
+        Catch ex As Exception
+            lblStatus.Text = "Status: An error occured - " & ex.Message
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The patient list is read each time the screen is shown, so patients added since are offered.
+    ''' </summary>
+    Private Sub frmTools_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Not Visible Then Exit Sub
+        Try
+            Load_PatientsCombo(cmbPatients, -1)
         Catch ex As Exception
             lblStatus.Text = "Status: An error occured - " & ex.Message
         End Try

@@ -36,4 +36,14 @@ Public Class ReportTests
         Assert.Contains("INSURANCES" & vbLf & "Insurance Name: Acme Health" & vbLf & "Primary Insurance: YES" & vbLf, text)
         Assert.Contains("DIAGNOSIS" & vbLf & "Diagnosis Name: Asthma" & vbLf, text)
     End Sub
+
+    <Fact>
+    Public Sub MedicalTools_OpenedAgain_OffersPatientsAddedSince()
+        Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
+        Dim frm As frmTools = Open(10)
+        Click(frm.btnClose)
+        Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Bob Roe')")
+        Open(10)
+        Assert.Equal(2, frm.cmbPatients.Items.Count)
+    End Sub
 End Class
