@@ -224,8 +224,8 @@ Partial Public Class frmAlerts
         If GetSetting(Application.ProductName, "Options", "Alert_DocVisits", False) = True Then
             ' Doctor visits are checked first. When one is due, the handler exits before the
             ' prescription check, so a due dose is not looked at until the visit alert is cleared.
-            ' When Alert_DocVisits is off, xDoctorVisit_ID keeps its last value, and
-            ' mnuShowAlerts_Click still shows it ahead of any reminder.
+            ' When Alert_DocVisits is off, xDoctorVisit_ID goes back to 0, so mnuShowAlerts_Click
+            ' shows the due reminder instead of the last visit found.
             xDoctorVisit_ID = CheckForDoctorVisit() + 0
             If xDoctorVisit_ID > 0 Then
                 'Show visit details in frmAlerts and load data
@@ -241,6 +241,8 @@ Partial Public Class frmAlerts
                 'hide timer
                 tmrAlerts.Enabled = False    'Start timer to display countinous reminders, or end it by removing a ref_ID
             End If
+        Else
+            xDoctorVisit_ID = 0
         End If
 
         ' Check if there is a reminder that the user has not confirmed

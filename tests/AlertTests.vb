@@ -125,4 +125,17 @@ Public Class AlertTests
         Click(CType(Open(14), frmAlerts).picMenuConsumptions)
         Assert.True(frmForm(7).Visible)
     End Sub
+
+    <Fact>
+    Public Sub VisitAlertsTurnedOff_ShowAlertsShowsTheDueReminder()
+        AddVisit(TimeOfDay(0, 0))
+        Tick()
+        Assert.Equal("Dr Who", Alerts.lblDoctor.Text)
+        SaveSetting("Solrora", "Options", "Alert_DocVisits", False)
+        AddReminder(TimeOfDay(0, 0))
+        Tick()
+        Raise(Alerts.mnuShowAlerts, "Click")
+        Assert.True(Alerts.mnuConsumedOnTime.Visible)
+        Assert.Equal("Aspirin", Alerts.lblPrescription.Text)
+    End Sub
 End Class
