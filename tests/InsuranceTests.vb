@@ -43,4 +43,29 @@ Public Class InsuranceTests
         f.chkMedicaid.Checked = False
         Assert.Equal({"Contract #", "Group #", "Subscriber #"}, {f.lblContract.Text, f.lblGroup.Text, f.lblSubscriber.Text})
     End Sub
+
+    <Fact>
+    Public Sub WebsiteButton_HandsTheSiteToXdgOpen_AddingHttpWhereItHasNone()
+        Dim dir = IO.Path.GetDirectoryName(DataFile)
+        Dim log = IO.Path.Combine(dir, "opened")
+        Dim recorder = IO.Path.Combine(dir, "xdg-open")
+        IO.File.WriteAllText(recorder, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & log & "'" & vbLf)
+        Shell("chmod +x " & recorder, AppWinStyle.Hide, True)
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", dir & ":" & path)
+        Try
+            Dim f As frmIns = Open(9)
+            For Each site In {"www.acme.example", "https://www.medicare.gov"}
+                f.txtInsuranceWeb.Text = site
+                Click(f.picSearchMedlinePlusRx)
+                For i = 1 To 100
+                    If IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains(site & vbLf) Then Exit For
+                    Threading.Thread.Sleep(50)
+                Next
+            Next
+            Assert.Equal("http://www.acme.example" & vbLf & "https://www.medicare.gov" & vbLf, IO.File.ReadAllText(log))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+        End Try
+    End Sub
 End Class
