@@ -16,11 +16,12 @@ Public Class frmPrintPreview
     End Sub
 
     ''' <summary>
-    ''' Each assignment adds its text to the end of the preview.
+    ''' Each assignment adds its text to the end of the preview; Nothing, as a patient with no
+    ''' active reminders gives, adds nothing.
     ''' </summary>
     Public WriteOnly Property Append2PrintOut() As String
         Set(ByVal Value As String)
-            rtfPrintPreview.AppendText(Value)
+            rtfPrintPreview.AppendText(Value & "")
         End Set
     End Property
 

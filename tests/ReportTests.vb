@@ -45,5 +45,9 @@ Public Class ReportTests
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Bob Roe')")
         Open(10)
         Assert.Equal(2, frm.cmbPatients.Items.Count)
+        ' Bob has no reminders yet: his checklist still opens.
+        frm.cmbPatients.SelectedIndex = 1
+        Click(frm.lnkReminderChecklist)
+        Assert.StartsWith("CREATED BY SOLRORA", PreviewText())
     End Sub
 End Class
