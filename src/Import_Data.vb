@@ -146,8 +146,8 @@ Public Module Import_Data
         ds.Tables(0).Rows.Add(dr)
         da1.Update(ds, "Patients")
         ' The new Patient_ID is only known after Update, so the row is read back by name. If
-        ' several patients share the name, Rows(0) is whichever row the database returns first.
-        da1 = New OleDb.OleDbDataAdapter("Select * From Patients WHERE Patient_FullName LIKE ?;", NEWDB_CONN)
+        ' several patients share the name, the newest row, the one just added, comes first.
+        da1 = New OleDb.OleDbDataAdapter("Select * From Patients WHERE Patient_FullName LIKE ? ORDER BY Patient_ID DESC;", NEWDB_CONN)
         da1.SelectCommand.Parameters.Add(New OleDb.OleDbParameter("@Patient_FullName", PAT.Patient_Name))
         ds = New DataSet
         da1.Fill(ds, "Patients")

@@ -17,6 +17,7 @@ Public Class XmlConfigFile
     'NOTE: I haven't used this for a project yet, let's give it a go and we'll see how bugs it has
 
     Private Function getAttribute(ByVal node As XmlNode, ByVal attribute As String, ByVal [default] As String) As String
+        attribute = XmlConvert.TitleEncode(attribute)
         If (Not m_DoesExist) Then
             Return [default]
         End If
@@ -201,6 +202,7 @@ Public Class XmlConfigFile
 
         section = XmlConvert.TitleEncode(section)
         key = XmlConvert.TitleEncode(key)
+        attribute = XmlConvert.TitleEncode(attribute)
 
         Dim sectionNode As XmlNode
         Dim keyNode As XmlNode
@@ -420,7 +422,7 @@ Public Class XmlConfigFile
 
         'test if I need to create it or not
         Dim valueAttribute As XmlAttribute
-        valueAttribute = node.Attributes.Item(attribute)
+        valueAttribute = node.Attributes(attribute)
 
         If valueAttribute Is Nothing Then
             'create it if missing

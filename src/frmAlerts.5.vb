@@ -106,7 +106,7 @@ Partial Public Class frmAlerts
             cmbAMPM.SelectedIndex = 1
         Else
             txtConsumptionHour.Text = Now.Hour
-            cmbAMPM.SelectedIndex = 0
+            cmbAMPM.SelectedIndex = IIf(Now.Hour = 12, 1, 0)
         End If
         txtConsumptionMinute.Text = Now.Minute
 
@@ -374,11 +374,11 @@ Partial Public Class frmAlerts
         Add_Consumption()
     End Sub
     ''' <summary>
-    ''' True when no consumption has been recorded today at or after the reminder's hour and
-    ''' minute. If the query fails, the function returns its default of False, so the reminder
-    ''' is treated as already taken.
+    ''' True when no consumption of the reminder's prescription has been recorded today at or
+    ''' after the reminder's hour and minute. If the query fails, the function returns its default
+    ''' of False, so the reminder is treated as already taken.
     ''' </summary>
-    Private Function NeedConsumption(ByVal xRemDate As Date) As Boolean
+    Private Function NeedConsumption(ByVal xRemDate As Date, ByVal Rx_ID As Integer) As Boolean
 
         Dim dsConsumption As New DataSet
         Dim daConsumption As OleDbDataAdapter
@@ -388,12 +388,13 @@ Partial Public Class frmAlerts
 
         daConsumption = New OleDbDataAdapter("Select * From Consumptions " & _
                                                             "WHERE Consumption_Date = ? " & _
-                                                            "AND Consumption_Time >= ? ;", ConnectionString)
+                                                            "AND Consumption_Time >= ? AND Prescription_ID = ?;", ConnectionString)
         daConsumption.SelectCommand.Parameters.Add("Consumption_Date", OleDbType.Date).Value = xCurrDate.Date
         ' OLE DB ignores parameter names and binds by position, so these two must stay in the
         ' same order as the ? marks. The time is placed on the OLE Automation zero day so only
         ' its time of day is compared against the stored time-only value.
         daConsumption.SelectCommand.Parameters.Add("Consumption_Time", OleDbType.Date).Value = Date.FromOADate(0).Add(New TimeSpan(xRemDate.Hour, xRemDate.Minute, 0))
+        daConsumption.SelectCommand.Parameters.Add("Prescription_ID", OleDbType.Integer).Value = Rx_ID
 
         Try
 
@@ -412,7 +413,7 @@ Partial Public Class frmAlerts
     ''' <summary>
     ''' Sets the visit's Reminder_Time to one hour after the current time, stored as "H:MM"
     ''' text. For example, at 14:00 it stores "15:00", and at 14:05 it stores "15:5" because
-    ''' single-digit minutes are not padded.
+    ''' single-digit minutes are not padded. At 23:10 it stores "0:10".
     ''' </summary>
     Public Sub RemindInOneHour(ByVal Visit_ID As Integer)
 
@@ -433,7 +434,7 @@ Partial Public Class frmAlerts
                 xDate = Now
 
                 Dim xNewTime As String
-                xNewTime = xDate.Hour + 1
+                xNewTime = (xDate.Hour + 1) Mod 24
                 If xDate.Minute = 0 Then
                     xNewTime += ":00"
                 Else
@@ -462,7 +463,7 @@ Partial Public Class frmAlerts
     End Sub
     ''' <summary>
     ''' Sets the visit's Reminder_Time to one hour before the visit's own DoctorVisit_Time. For
-    ''' example, a visit at 10:30 gives "9:30".
+    ''' example, a visit at 10:30 gives "9:30", and one at 0:30 gives "23:30".
     ''' </summary>
     Public Sub RemindInOneHourBefore(ByVal Visit_ID As Integer)
 
@@ -483,7 +484,7 @@ Partial Public Class frmAlerts
                 xDate = drVisit("DoctorVisit_Time")
 
                 Dim xNewTime As String
-                xNewTime = xDate.Hour - 1
+                xNewTime = (xDate.Hour + 23) Mod 24
                 If xDate.Minute = 0 Then
                     xNewTime += ":00"
                 Else
@@ -531,9 +532,8 @@ Partial Public Class frmAlerts
             ' "1:45 PM". Non-numeric input throws here, and the catch below reports it in the
             ' status label, so no row is added.
             drConsumption("Consumption_Time") = CDate(txtConsumptionHour.Text & ":" & txtConsumptionMinute.Text & " " & IIf(cmbAMPM.SelectedIndex = 0, "AM", "PM"))
-            ' The date is stored as MM/dd/yyyy text taken from the picker, independent of the
-            ' time fields.
-            drConsumption("Consumption_Date") = Format(dtmConsumptionDate.Value, "MM/dd/yyyy")
+            ' The date is the picker's, without its time part, independent of the time fields.
+            drConsumption("Consumption_Date") = dtmConsumptionDate.Value.Date
             ' Option Strict Off lets + 0 convert the SelectedValue object to a number. Both
             ' combos must have a selection, or the conversion throws and the catch handles it.
             drConsumption("Patient_ID") = cmbPatients.SelectedValue + 0
@@ -558,6 +558,7 @@ Partial Public Class frmAlerts
 #Region "Alert Timer"
 
     Private Sub tmrAlerts_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrAlerts.Tick
+        Dim oldIcon As System.Drawing.Icon = NotifyReminder.Icon
 
         ' A pending doctor visit takes precedence over a pending medication reminder. Each
         ' alert kind stops flashing and resets the icon when its option is off, and a missing
@@ -615,6 +616,8 @@ Partial Public Class frmAlerts
             Me.tmrAlerts.Enabled = False
             NotifyReminder.Icon = New System.Drawing.Icon(Application.StartupPath & "\Images\Icons\Solrora_Icon.ico")
         End If
+        ' The icon each tick replaces is released.
+        If oldIcon IsNot Nothing AndAlso oldIcon IsNot NotifyReminder.Icon Then oldIcon.Dispose()
 
     End Sub
 
@@ -673,7 +676,7 @@ Partial Public Class frmAlerts
             ' even if the per-row queries take a while.
             xNow = Now
             xRem = drReminder("Reminder_Time")
-            If NeedConsumption(xRem) = True Then
+            If NeedConsumption(xRem, drReminder("Prescription_ID")) = True Then
                 ' A reminder is due once the current time reaches its hour and minute. With a
                 ' reminder at 8:30, a check at 9:10 (later hour) or 8:30 (same hour, minute
                 ' reached) returns it, but a check at 8:29 does not.

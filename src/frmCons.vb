@@ -266,8 +266,8 @@ Public Class frmCons
                 ' CDbl throws on text that is not a number, such as the default "Quantity". The
                 ' Catch below shows the message and nothing is saved.
                 MyDataRow.Item("Consumption_Quantity") = CDbl(txtConsumptionQuantity.Text) + 0
-                ' The date is stored as a month-first string, not as the picker's DateTime.
-                MyDataRow.Item("Consumption_Date") = Format(dtmConsumptionDate.Value, "MM/dd/yyyy")
+                ' The date is the picker's, without its time part.
+                MyDataRow.Item("Consumption_Date") = dtmConsumptionDate.Value.Date
                 ' cmbAMPM holds AM at index 0 and PM at index 1. For example, hour "3", minute
                 ' "07" and PM build "3:07 PM" for CDate; text that CDate cannot parse throws and
                 ' is caught.
@@ -279,7 +279,7 @@ Public Class frmCons
                 MyDataRow = MyDataSet.Tables("Consumptions").NewRow
                 MyDataRow.Item("Consumption_Dosage") = txtConsumptionDosage.Text & ""
                 MyDataRow.Item("Consumption_Quantity") = CDbl(txtConsumptionQuantity.Text) + 0
-                MyDataRow.Item("Consumption_Date") = Format(dtmConsumptionDate.Value, "MM/dd/yyyy")
+                MyDataRow.Item("Consumption_Date") = dtmConsumptionDate.Value.Date
                 MyDataRow.Item("Consumption_Time") = CDate(txtConsumptionHour.Text & ":" & txtConsumptionMinute.Text & " " & IIf(cmbAMPM.SelectedIndex = 0, "AM", "PM"))
                 ' Only new rows get their prescription and patient links. Updated rows keep the
                 ' ones already stored.
@@ -322,13 +322,14 @@ Public Class frmCons
         Currenthour = Currentdate.Hour + 0
         Currentminute = Currentdate.Minute + 0
 
-        ' Converts 24-hour time for display; for example, 15:20 shows as 3 and 20 with PM.
+        ' Converts 24-hour time for display; for example, 15:20 shows as 3 and 20 with PM, and
+        ' 12:20 as 12 and 20 with PM.
         If Currenthour > 12 Then
             cmbAMPM.SelectedIndex = 1
             txtConsumptionHour.Text = Currenthour - 12
             txtConsumptionMinute.Text = Currentminute
         Else
-            cmbAMPM.SelectedIndex = 0
+            cmbAMPM.SelectedIndex = IIf(Currenthour = 12, 1, 0)
             txtConsumptionHour.Text = Currenthour
             txtConsumptionMinute.Text = Currentminute
         End If
@@ -348,10 +349,10 @@ Public Class frmCons
         Dim MyDataAdapter As New OleDbDataAdapter("Select * From Consumptions WHERE Consumption_ID = ?;", ConnectionString)
         MyDataAdapter.SelectCommand.Parameters.AddWithValue("Consumption_ID", myItem.ItemVal)
         Dim CommandBuilder As New OleDbCommandBuilder(MyDataAdapter)
-        MyDataAdapter.Fill(MyDataSet, "Consumptions")
-        If MyDataSet.Tables("Consumptions").Rows.Count > 0 Then
-            Dim MyDataRow As DataRow = MyDataSet.Tables("Consumptions").Rows(0)
-            Try
+        Try
+            MyDataAdapter.Fill(MyDataSet, "Consumptions")
+            If MyDataSet.Tables("Consumptions").Rows.Count > 0 Then
+                Dim MyDataRow As DataRow = MyDataSet.Tables("Consumptions").Rows(0)
                 ' Delete only marks the row; the database change happens in Update below. If
                 ' Update fails, the Catch overwrites this success message.
                 MyDataRow.Delete()
@@ -365,10 +366,10 @@ Public Class frmCons
                 ' Re-runs the prescription handler to reload the list and re-enable the action
                 ' links.
                 cmbPrescription_SelectedIndexChanged(sender, e)
-            Catch ex As Exception
-                lblStatus.Text = "Status: An error occured - " & ex.Message
-            End Try
-        End If
+            End If
+        Catch ex As Exception
+            lblStatus.Text = "Status: An error occured - " & ex.Message
+        End Try
 
     End Sub
 
@@ -454,8 +455,8 @@ Public Class frmCons
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        ' The path is relative, so it resolves against the process's current directory.
-        Help.ShowHelp(Me, "help/solrora.chm")
+        ' The path is built from the program's own folder, whatever the current directory.
+        Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 #End Region
 

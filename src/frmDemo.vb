@@ -218,7 +218,7 @@ Partial Public Class frmDemo
 
             Dim strCommands() As String
             Dim i As Integer
-            strCommands = strCommandLine.TrimStart(Application.ExecutablePath).Split(" ")
+            strCommands = strCommandLine.Replace(Application.ExecutablePath, "").Split(" ")
             For i = 0 To UBound(strCommands)
                 If strCommands(i) = "h" Then
                     blnTrayMode = True
@@ -241,7 +241,7 @@ Partial Public Class frmDemo
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        System.Windows.Forms.Help.ShowHelp(Me, "help/solrora.chm")
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 
 End Class

@@ -225,8 +225,8 @@ Public Class frmDiag
         Dim objDataSet As New DataSet()
         Dim objDataAdapter As OleDbDataAdapter
 
-        ' Only a negative PatientID stops the save here; zero passes on to the save.
-        If PatientID < 0 Then
+        ' Without a patient (PatientID 0 or less) nothing is saved.
+        If PatientID <= 0 Then
 
             Exit Sub
 
@@ -330,6 +330,7 @@ Public Class frmDiag
                 lblStatus.Text = "Status: My Diagnosis was successfully deleted!"
 
             Catch ex As Exception
+                lblStatus.Text = "Status: An error occured - " & ex.Message()
             End Try
 
         End If
@@ -353,7 +354,7 @@ Public Class frmDiag
         ' reloads the list first.
         Call cmbPatients_SelectedIndexChanged(sender, e)
 
-        cmbDiagnosis.Enabled = True
+        cmbDiagnosis.Enabled = cmbDiagnosis.Items.Count > 0
 
         cmbCondition.Enabled = False
         lblStatus.Text = "Status: Ready"
@@ -474,7 +475,7 @@ Public Class frmDiag
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
 
-        Help.ShowHelp(Me, "help/solrora.chm")
+        Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
 
     End Sub
 

@@ -164,7 +164,7 @@ Public Class frmDocVis
     End Sub
 
     Private Sub cmbDoctors_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbDoctors.SelectedIndexChanged
-        If cmbDoctors.Items.Count < 0 Then
+        If cmbDoctors.Items.Count = 0 Then
             Dim mydate As New Date
             mydate = Now
             If mydate.Hour > 12 Then
@@ -218,9 +218,8 @@ Public Class frmDocVis
             If mydataset.Tables("Doctor_Visits").Rows.Count > 0 Then
                 myrow = mydataset.Tables("Doctor_Visits").Rows(0)
                 myrow("DoctorVisit_Reason") = txtVisitation_Reason.Text & ""
-                ' The date is stored as month/day/year text, and any time part of the picker is
-                ' dropped.
-                myrow("DoctorVisit_Date") = Format(dtmVisitationDate.Value, "MM/dd/yyyy")
+                ' The date is the picker's, and any time part of the picker is dropped.
+                myrow("DoctorVisit_Date") = dtmVisitationDate.Value.Date
                 ' The time is rebuilt from the three fields and parsed by CDate, so "2", "05" and
                 ' PM store 14:05. Non-numeric text makes CDate throw, and the Catch below reports
                 ' it in the status line.
@@ -231,7 +230,7 @@ Public Class frmDocVis
             Else
                 myrow = mydataset.Tables("Doctor_Visits").NewRow
                 myrow("DoctorVisit_Reason") = txtVisitation_Reason.Text & ""
-                myrow("DoctorVisit_Date") = Format(dtmVisitationDate.Value, "MM/dd/yyyy")
+                myrow("DoctorVisit_Date") = dtmVisitationDate.Value.Date
                 myrow("DoctorVisit_Time") = CDate(txtHour.Text & ":" & txtMinute.Text & " " & IIf(cmbAMPM.SelectedIndex = 0, "AM", "PM"))
                 ' Patient_ID is written only for a new row. An update keeps the row's original
                 ' patient even if the combo now shows another.
@@ -254,13 +253,14 @@ Public Class frmDocVis
     Private Sub lnkAdd_Visit_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkAdd_Visit.LinkClicked
         Dim mydate As New Date
         mydate = Now
-        ' Hours 13 to 23 become 1 to 11 with PM. Every other hour is shown unchanged under AM.
+        ' Hours 13 to 23 become 1 to 11 with PM, and 12 stays 12 with PM. Every other hour is
+        ' shown unchanged under AM.
         If mydate.Hour > 12 Then
             txtHour.Text = mydate.Hour - 12
             cmbAMPM.SelectedIndex = 1
         Else
             txtHour.Text = mydate.Hour
-            cmbAMPM.SelectedIndex = 0
+            cmbAMPM.SelectedIndex = IIf(mydate.Hour = 12, 1, 0)
         End If
         txtVisitation_Reason.Text = ""
         txtMinute.Text = mydate.Minute
@@ -306,16 +306,15 @@ Public Class frmDocVis
         Dim myMylistItem As MyListItem
         myMylistItem = objItem
         Dim mydataset As New DataSet
-        ' These lookups run before the Try, so only the delete and update below report errors in
-        ' the status line.
+        ' The lookup, the delete and the update all report errors in the status line.
         Dim mycommand As New OleDb.OleDbDataAdapter("Select * From Doctor_Visits WHERE DoctorVisit_ID = ?;", ConnectionString)
         mycommand.SelectCommand.Parameters.Add(New OleDb.OleDbParameter("DoctorVisit_ID", myMylistItem.ItemVal))
         Dim mybuilder As New OleDb.OleDbCommandBuilder(mycommand)
-        mycommand.Fill(mydataset, "Doctor_Visits")
-        If mydataset.Tables("Doctor_Visits").Rows.Count > 0 Then
-            Dim myrow As DataRow
-            myrow = mydataset.Tables("Doctor_Visits").Rows(0)
-            Try
+        Try
+            mycommand.Fill(mydataset, "Doctor_Visits")
+            If mydataset.Tables("Doctor_Visits").Rows.Count > 0 Then
+                Dim myrow As DataRow
+                myrow = mydataset.Tables("Doctor_Visits").Rows(0)
                 ' Delete only marks the row. The following Update is what sends the DELETE to the
                 ' database.
                 myrow.Delete()
@@ -325,10 +324,10 @@ Public Class frmDocVis
                 cmbDoctors_SelectedIndexChanged(sender, e)
                 lblStatus.Text = "Status: My Visitation was successfully deleted!"
                 Load_DoctorVisits_List(lstVisitations, cmbPatients.SelectedValue + 0, False)
-            Catch MyEx As Exception
-                lblStatus.Text = "Status: An error occured - " & MyEx.Message
-            End Try
-        End If
+            End If
+        Catch MyEx As Exception
+            lblStatus.Text = "Status: An error occured - " & MyEx.Message
+        End Try
     End Sub
 
     Private Sub lstVisitations_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstVisitations.SelectedIndexChanged
@@ -400,7 +399,7 @@ Public Class frmDocVis
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        System.Windows.Forms.Help.ShowHelp(Me, "help/solrora.chm")
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 
     Private Sub lnkShowNew_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkShowNew.LinkClicked

@@ -247,7 +247,7 @@ Public Class frmIns
                 cmbPatients.Enabled = True
                 lblStatus.Text = "Status: My Insurance was successfully deleted!"
             Catch ex As Exception
-
+                lblStatus.Text = "Status: An error occured - " & ex.Message
             End Try
         End If
         ' The list is reloaded whether or not the delete succeeded, so it always matches the
@@ -272,7 +272,7 @@ Public Class frmIns
         ' insurance's values, or add mode when the patient has none.
         Call Load_InsurancesCombo(cmbInsurances, cmbPatients.SelectedValue + 0)
         cmbPatients_SelectedIndexChanged(sender, e)
-        cmbInsurances.Enabled = True
+        cmbInsurances.Enabled = cmbInsurances.Items.Count > 0
         cmbPatients.Enabled = True
         lblStatus.Text = "Status: Ready"
     End Sub
@@ -435,10 +435,10 @@ Public Class frmIns
     End Sub
 
     ''' <summary>
-    ''' The help file path is relative, so it resolves against the process's current directory.
+    ''' The help file path is built from the program's own folder, whatever the current directory.
     ''' </summary>
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        Help.ShowHelp(Me, "help/solrora.chm")
+        Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 
     Private Sub txtInsuranceGroup_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInsuranceGroup.GotFocus

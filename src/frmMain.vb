@@ -197,8 +197,7 @@ Public Class frmMain
         hideShowForm(Me, frmForm(13), 0, 0)
     End Sub
     Private Sub lhlpHelpnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        ' The help path is relative and, unlike the settings file, is not built from
-        ' Application.StartupPath.
-        System.Windows.Forms.Help.ShowHelp(Me, "help/solrora.chm")
+        ' The help path is built from Application.StartupPath, as the settings file's is.
+        System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 End Class

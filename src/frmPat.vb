@@ -168,6 +168,6 @@ Public Class frmPat
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        Help.ShowHelp(Me, "help/solrora.chm")
+        Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 End Class

@@ -190,9 +190,9 @@ Public Class frmRx
     End Sub
 
     ''' <summary>
-    ''' The help file path is relative, so it resolves against the process's current directory.
+    ''' The help file path is built from the program's own folder, whatever the current directory.
     ''' </summary>
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
-        Help.ShowHelp(Me, "help/solrora.chm")
+        Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub
 End Class

@@ -88,6 +88,7 @@ Module modDatabase
                     ' The index matches the combo position only because the combo is bound to this
                     ' same table in the same name order. The caller sets SelectedIndex from the
                     ' return value.
+                    cmbPat.Enabled = True
                     Return Counter
                 End If
                 Counter += 1
@@ -353,7 +354,7 @@ Module modDatabase
         If RxDrs.Tables("Prescriptions").Rows.Count > 0 Then
             Return RxDrs.Tables("Prescriptions").Rows(0)("Patient_ID") & ""
         Else
-            Return "Unknown"
+            Return 0
         End If
     End Function
     Public Function Get_PatientName(ByVal Pat_ID As Integer) As String

@@ -64,9 +64,9 @@ Public Module modForms
 
     End Sub
 
-    Public Sub ShowForm(ByVal xForm As System.Windows.Forms.Form)
-        If IsNothing(xForm) Then
-            Select Case xForm.Name
+    Public Sub ShowForm(ByRef xForm As System.Windows.Forms.Form)
+        If IsNothing(xForm) OrElse xForm.IsDisposed Then
+            Select Case xForm?.Name
                 Case "frmWelcome"
                     xForm = New frmWelcome
                 Case "frmMain"
@@ -151,7 +151,7 @@ Public Module modForms
             xpoint.X = CInt(System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Width / 2 - frmShow.Width / 2)
             xpoint.Y = CInt(System.Windows.Forms.Screen.PrimaryScreen.WorkingArea.Height / 2 - frmShow.Height / 2)
 
-            If frmShow.Location.X <> xpoint.X And frmShow.Location.Y <> xpoint.Y Then
+            If frmShow.Location.X <> xpoint.X Or frmShow.Location.Y <> xpoint.Y Then
                 frmShow.Location = xpoint
                 frmShow.Height = dHeight
                 frmShow.Width = dWidth
@@ -256,7 +256,7 @@ Public Module modForms
     End Sub
     Public Sub Hide_All()
         Dim x As Integer
-        For x = 0 To 18
+        For x = 0 To 19
             frmForm(x).Hide()
         Next
 
@@ -291,8 +291,10 @@ Public Module modForms
         frm.Hide()
         frm.NotifyReminder.Visible = True
         ' The icon is read from Images\Icons under the startup folder. If the file is missing, the
-        ' Icon constructor throws.
+        ' Icon constructor throws. The icon it replaces is released.
+        Dim oldIcon As Icon = frm.NotifyReminder.Icon
         frm.NotifyReminder.Icon = New Icon(System.Windows.Forms.Application.StartupPath & "\Images\Icons\Solrora_Icon.ico")
+        If oldIcon IsNot Nothing Then oldIcon.Dispose()
         frm.NotifyReminder.Text = "Solrora"
         frm.tmrReminders.Enabled = True
         frm.tmrAlerts.Enabled = False

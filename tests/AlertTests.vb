@@ -81,6 +81,17 @@ Public Class AlertTests
     End Sub
 
     <Fact>
+    Public Sub AnotherPrescriptionTaken_LeavesTheReminderDue()
+        Sql("INSERT INTO Prescriptions (Patient_ID, Prescription_Name) VALUES (2, 'Zinc')")
+        Dim due = TimeOfDay(Now.Hour, Now.Minute)
+        AddReminder(due)
+        Sql("INSERT INTO Consumptions (Patient_ID, Prescription_ID, Consumption_Date, Consumption_Time) VALUES (2, 2, ?, ?)", Now.Date, due)
+        Tick()
+        Assert.True(Alerts.mnuConsumedOnTime.Visible)
+        Assert.Equal("Aspirin", Alerts.lblPrescription.Text)
+    End Sub
+
+    <Fact>
     Public Sub DontRemindMe_ClearsReminderActive()
         AddReminder(TimeOfDay(0, 0))
         Tick()
@@ -98,12 +109,13 @@ Public Class AlertTests
         Assert.False(Alerts.mnuConsumedOnTime.Visible)
         Assert.Equal("Dr Who", Alerts.lblDoctor.Text)
 
-        ' From 23:00 the program writes "24:mm", which is no time, so nothing is stored then.
-        If Now.Hour = 23 Then Return
         Dim inOneHour = Now.AddHours(1)
         Click(Alerts.lnkRemindOneHour)
         Dim remind = CDate(Sql("SELECT Reminder_Time FROM Doctor_Visits").Rows(0)(0))
         Assert.Equal({inOneHour.Hour, inOneHour.Minute}, {remind.Hour, remind.Minute})
+
+        ' From 23:00 the hour ahead is past midnight, which the visit's day has already passed.
+        If Now.Hour = 23 Then Return
 
         Tick()
         Assert.False(Alerts.mnuVisits_DontRemindMe.Visible)

@@ -38,6 +38,15 @@ Public Class ConfigFileTests
         Assert.Equal("on", New XmlConfigFile(IO.Path.Combine(Dir, "t.xml")).GetString("Options", "1 Key (a&b)", "off"))
     End Sub
 
+    <Fact>
+    Public Sub SectionAttribute_WithASpaceInItsName_IsReadBackAndDeleted()
+        Dim path = IO.Path.Combine(Dir, "a.xml")
+        Assert.True(New XmlConfigFile(path).WriteSectionAttribute("Options", "last run", "monday"))
+        Assert.Equal("monday", New XmlConfigFile(path).GetSectionAttribute("Options", "last run", "never"))
+        Assert.True(New XmlConfigFile(path).DeleteSectionAttribute("Options", "last run"))
+        Assert.Equal("never", New XmlConfigFile(path).GetSectionAttribute("Options", "last run", "never"))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.Directory.Delete(Dir, True)
     End Sub

@@ -8,6 +8,8 @@ Public Class ConsumptionTests
         Dim f As frmCons = Open(7)
         Click(f.lnkAdd_Consumption)
         Assert.Equal("5 mg", f.txtConsumptionDosage.Text)
+        ' The fields start at the current hour, noon as 12 PM.
+        Assert.Equal(Now.Hour, CDate(f.txtConsumptionHour.Text & ":00 " & f.cmbAMPM.Text).Hour)
         f.txtConsumptionHour.Text = "12"
         f.txtConsumptionMinute.Text = "15"
         f.cmbAMPM.SelectedIndex = 1

@@ -5,6 +5,10 @@ Public Class DiagnosisTests
     Public Sub AddEditDelete_ThroughTheLinks()
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
         Dim f As frmDiag = Open(16)
+        ' With no patient handed over, Update saves nothing.
+        f.txtDiagnosisName.Text = "Orphan"
+        Click(f.lnkUpdate)
+        Assert.Equal(0, Sql("SELECT * FROM Diagnosis").Rows.Count)
         ' The Patients screen hands its patient over.
         f.PatientID = 1
         f.txtDiagnosisName.Text = "Asthma"

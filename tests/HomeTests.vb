@@ -34,11 +34,23 @@ Public Class HomeTests
         Dim home As frmMain = Open(1)
         Dim alerts As frmAlerts = frmForm(14)
         alerts.tmrReminders.Enabled = False
+        frmForm(19).Show()
         Click(home.btnHide)
         Assert.DoesNotContain(frmForm, Function(f) f IsNot Nothing AndAlso f.Visible)
         Assert.True(alerts.NotifyReminder.Visible)
         Assert.True(alerts.tmrReminders.Enabled)
         Assert.False(alerts.tmrAlerts.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ShowForm_MakesAClosedWindowAgainInItsSlot_AndPassesOverAnEmptySlot()
+        Open(1)
+        frmForm(2).Dispose()
+        ShowForm(frmForm(2))
+        Assert.IsType(Of frmPat)(frmForm(2))
+        Assert.True(frmForm(2).Visible)
+        ShowForm(frmForm(20))
+        Assert.Null(frmForm(20))
     End Sub
 
     <Fact>

@@ -30,6 +30,15 @@ Public Class InsuranceTests
 
         Click(f.lnkDelete)
         Assert.Equal("Beta;", Names())
+
+        ' Cancel after the last insurance is deleted leaves the screen ready to add one.
+        Click(f.lnkDelete)
+        Assert.True(f.lnkCancel.Enabled)
+        Click(f.lnkCancel)
+        Assert.False(f.cmbInsurances.Enabled)
+        f.txtInsuranceName.Text = "Gamma"
+        Click(f.lnkUpdate)
+        Assert.Equal("Gamma;", Names())
     End Sub
 
     <Fact>

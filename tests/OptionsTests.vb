@@ -35,8 +35,9 @@ Public Class OptionsTests
     End Sub
 
     ''' <summary>
-    ''' The older database keeps old IDs (7 and 9) that the new one will not give, so the join
-    ''' below holds only when each prescription is linked to its patient's new ID.
+    ''' The older database keeps old IDs (7, 9 and 11) that the new one will not give, so the join
+    ''' below holds only when each prescription is linked to its patient's new ID, the two
+    ''' patients named Ann Lee included.
     ''' </summary>
     <Fact>
     Public Sub Import_OlderDatabase_AddsPatientsDoctorsPrescriptionsAndPharmacy()
@@ -50,12 +51,12 @@ Public Class OptionsTests
                 "CREATE TABLE Prescription (Script_ID INT, Script_Name TEXT, Script_Number TEXT, Script_Dosage TEXT, Script_Directions TEXT," &
                 " Script_GenericName TEXT, Script_Date DATETIME, Script_Refillz INT, Script_QTY INT);" &
                 "CREATE TABLE Script_Patient (Script_ID INT, Patient_ID INT);" &
-                "INSERT INTO Patient VALUES (7, 'Ann Lee', '555-1', ''), (9, 'Bob Ray', '555-2', '');" &
+                "INSERT INTO Patient VALUES (7, 'Ann Lee', '555-1', ''), (9, 'Bob Ray', '555-2', ''), (11, 'Ann Lee', '555-6', '');" &
                 "INSERT INTO Doctor VALUES (7, 'Dr Who', 'City', '555-3'), (9, 'Dr No', 'Bay', '555-4');" &
                 "INSERT INTO Pharmacy VALUES ('Corner Drugs', '555-5');" &
                 "INSERT INTO Prescription VALUES (1, 'Aspirin', 'A1', '100mg', 'Daily', 'ASA', NULL, 2, 30)," &
-                " (2, 'Zinc', 'Z1', '50mg', 'Nightly', 'Zn', NULL, 0, 60);" &
-                "INSERT INTO Script_Patient VALUES (1, 7), (2, 9);", cn).ExecuteNonQuery()
+                " (2, 'Zinc', 'Z1', '50mg', 'Nightly', 'Zn', NULL, 0, 60), (3, 'Calcium', 'C1', '1g', 'Daily', 'Ca', NULL, 0, 90);" &
+                "INSERT INTO Script_Patient VALUES (1, 7), (2, 9), (3, 11);", cn).ExecuteNonQuery()
         End Using
 
         Dim frm As frmOptions = Open(13)
@@ -64,9 +65,9 @@ Public Class OptionsTests
         Raise(frm.dlgImport, "FileOk", New CancelEventArgs)
 
         Assert.Equal("Status: Imported Data Successfuly", frm.lblStatus.Text)
-        Dim rx = Sql("SELECT Patient_FullName || ' ' || Prescription_Name FROM Prescriptions r JOIN Patients p ON p.Patient_ID = r.Patient_ID ORDER BY 1")
-        Assert.Equal(2, rx.Rows.Count)
-        Assert.Equal({"Ann Lee Aspirin", "Bob Ray Zinc"}, {rx.Rows(0)(0), rx.Rows(1)(0)})
+        Dim rx = Sql("SELECT Patient_FullName || ' ' || Patient_Phone || ' ' || Prescription_Name FROM Prescriptions r JOIN Patients p ON p.Patient_ID = r.Patient_ID ORDER BY 1")
+        Assert.Equal(3, rx.Rows.Count)
+        Assert.Equal({"Ann Lee 555-1 Aspirin", "Ann Lee 555-6 Calcium", "Bob Ray 555-2 Zinc"}, {rx.Rows(0)(0), rx.Rows(1)(0), rx.Rows(2)(0)})
         Assert.Equal("Dr No Dr Who", Sql("SELECT group_concat(Doctor_FullName, ' ') FROM (SELECT Doctor_FullName FROM Doctors ORDER BY 1)").Rows(0)(0))
         Assert.Equal("Corner Drugs", Sql("SELECT group_concat(Pharmacy_Name) FROM Pharmacies").Rows(0)(0))
     End Sub

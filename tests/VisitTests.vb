@@ -10,6 +10,8 @@ Public Class VisitTests
     Public Sub AddEditDelete_ThroughTheLinks()
         Dim f As frmDocVis = Open(6)
         Click(f.lnkAdd_Visit)
+        ' The fields start at the current hour, noon as 12 PM.
+        Assert.Equal(Now.Hour, CDate(f.txtHour.Text & ":00 " & f.cmbAMPM.Text).Hour)
         f.dtmVisitationDate.Value = Now.Date.AddDays(1)
         f.txtHour.Text = "2"
         f.txtMinute.Text = "05"
@@ -27,6 +29,21 @@ Public Class VisitTests
         Assert.Equal("Status: My Visitation was successfully deleted!", f.lblStatus.Text)
         Assert.Equal(0, Sql("SELECT * FROM Doctor_Visits").Rows.Count)
         Assert.Equal(0, f.lstVisitations.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DayFirstRegionalSettings_KeepTheVisitDate()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim f As frmDocVis = Open(6)
+            Click(f.lnkAdd_Visit)
+            f.dtmVisitationDate.Value = #3/4/2027#
+            Click(f.lnkUpdate_Visit)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(#3/4/2027#, Sql("SELECT DoctorVisit_Date FROM Doctor_Visits").Rows(0)(0))
     End Sub
 
     <Fact>
