@@ -390,7 +390,7 @@ Partial Public Class frmAlerts
                                                             "WHERE Consumption_Date = ? " & _
                                                             "AND Consumption_Time >= ? AND Prescription_ID = ?;", ConnectionString)
         daConsumption.SelectCommand.Parameters.Add("Consumption_Date", OleDbType.Date).Value = xCurrDate.Date
-        ' OLE DB ignores parameter names and binds by position, so these two must stay in the
+        ' OLE DB ignores parameter names and binds by position, so these three must stay in the
         ' same order as the ? marks. The time is placed on the OLE Automation zero day so only
         ' its time of day is compared against the stored time-only value.
         daConsumption.SelectCommand.Parameters.Add("Consumption_Time", OleDbType.Date).Value = Date.FromOADate(0).Add(New TimeSpan(xRemDate.Hour, xRemDate.Minute, 0))

@@ -218,7 +218,7 @@ Partial Public Class frmDemo
 
             Dim strCommands() As String
             Dim i As Integer
-            strCommands = strCommandLine.Replace(Application.ExecutablePath, "").Split(" ")
+            strCommands = strCommandLine.TrimStart(Application.ExecutablePath).Split(" ")
             For i = 0 To UBound(strCommands)
                 If strCommands(i) = "h" Then
                     blnTrayMode = True
