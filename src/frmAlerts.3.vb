@@ -1,4 +1,0 @@
-Partial Public Class frmAlerts
-    Inherits System.Windows.Forms.Form
-
-End Class
