@@ -9,9 +9,9 @@ Public Class ConfigList
     ''' can be stored more than once. The return value is the new item's index.
     ''' </summary>
     Public Function Add(ByVal [section] As String, ByVal [key] As String, ByVal [keyId] As Integer, ByVal [value] As Object) As Integer
-        Dim i As New ConfigItem([section], [key], [keyId], CType([value], Object))
+        Dim i As New ConfigItem([section], [key], [keyId], [value])
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
@@ -20,7 +20,7 @@ Public Class ConfigList
         ' keyId all use it.
         Dim i As New ConfigItem([section], [key], -1, Nothing)
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
@@ -29,16 +29,16 @@ Public Class ConfigList
     ''' String value must be passed as Object to end up in Value.
     ''' </summary>
     Friend Function Add(ByVal [key] As String, ByVal [value] As Object) As Integer
-        Dim i As New ConfigItem("", [key], -1, CType([value], Object))
+        Dim i As New ConfigItem("", [key], -1, [value])
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
     Public Function Add(ByVal [section] As String, ByVal [key] As String, ByVal [value] As Object) As Integer
-        Dim i As New ConfigItem([section], [key], -1, CType([value], Object))
+        Dim i As New ConfigItem([section], [key], -1, [value])
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
@@ -47,14 +47,14 @@ Public Class ConfigList
         ' is Nothing when none is given.
         Dim i As New ConfigItem([section], "", -1, Nothing)
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
     Friend Function Add(ByVal [value] As Object) As Integer
-        Dim i As New ConfigItem("", "", -1, CType([value], Object))
+        Dim i As New ConfigItem("", "", -1, [value])
         With Me.InnerList
-            Return .Add(CType(i, Object))
+            Return .Add(i)
         End With
     End Function
 
