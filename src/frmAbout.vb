@@ -22,7 +22,7 @@ Public Class frmAbout
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
 
     Private Sub lnkHelp_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked

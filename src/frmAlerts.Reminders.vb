@@ -13,34 +13,34 @@ Partial Public Class frmAlerts
 #Region "Menu Events"
 
     Private Sub lnkMenu01_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu01.LinkClicked
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub lnkMenu02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu02.LinkClicked
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub lnkMenu03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu03.LinkClicked
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub lnkMenu04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu04.LinkClicked
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub lnkMenu05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu05.LinkClicked
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub lnkMenu06_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu06.LinkClicked
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub lnkMenu07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu07.LinkClicked
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub lnkMenu08_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu08.LinkClicked
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     Private Sub lnkMenu09_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu09.LinkClicked
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub lnkMenu10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu10.LinkClicked
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
 
 #End Region
@@ -48,28 +48,28 @@ Partial Public Class frmAlerts
 #Region "Picture Box Menu Click Event"
 
     Private Sub picMenuMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuMain.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub picMenuPatients_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPatients.Click
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub picMenuDoctors_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctors.Click
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub picMenuPharmacies_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPharmacies.Click
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub picMenuPrescriptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPrescriptions.Click
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub picMenuDoctorVisits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctorVisits.Click
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub picMenuConsumption_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub picMenuReminders_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     ''' <summary>
     ''' Closing stops the alert flashing but re-enables reminder polling, so due reminders are
@@ -79,13 +79,13 @@ Partial Public Class frmAlerts
         Me.tmrAlerts.Enabled = False
         Me.tmrReminders.Enabled = True
         Hide_All()
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub picMenuTools_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuTools.Click
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub picMenuInsurances_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuInsurances.Click
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
 
 #End Region

@@ -295,7 +295,7 @@ Partial Public Class frmAlerts
         SaveSetting(Application.ProductName, "Options", "Alert_Audio", False)
         SaveSetting(Application.ProductName, "Options", "Alert_Enabled", False)
 
-        Call modForms.hideShowForm(Me, frmForm(1), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
         Call HideVisitsConsumptions()
     End Sub
 
@@ -311,7 +311,7 @@ Partial Public Class frmAlerts
     Private Sub mnuShowReminders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowReminders.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(8), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
 
         ' Every section handler follows the same pattern: stop tmrAlerts, restart tmrReminders,
         ' and hide the alert controls so the next tick starts from a clean state.
@@ -325,7 +325,7 @@ Partial Public Class frmAlerts
     Private Sub mnuShowConsumptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowConsumptions.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(7), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
 
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
@@ -336,7 +336,7 @@ Partial Public Class frmAlerts
     Private Sub mnuShowSolrora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowSolrora.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(1), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
 
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
@@ -372,7 +372,7 @@ Partial Public Class frmAlerts
     Private Sub mnuPatients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPatients.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(2), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -381,7 +381,7 @@ Partial Public Class frmAlerts
     Private Sub mnuDoctors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDoctors.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(3), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -390,7 +390,7 @@ Partial Public Class frmAlerts
     Private Sub mnuPharmacies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPharmacies.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(4), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -399,7 +399,7 @@ Partial Public Class frmAlerts
     Private Sub mnuPrescriptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPrescriptions.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(5), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -476,7 +476,7 @@ Partial Public Class frmAlerts
     Private Sub mnuDoctorVisits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDoctorVisits.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(6), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -485,7 +485,7 @@ Partial Public Class frmAlerts
     Private Sub mnuInsurances_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuInsurances.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(9), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()
@@ -494,7 +494,7 @@ Partial Public Class frmAlerts
     Private Sub mnuMedicalTools_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMedicalTools.Click
         Call Hide_All()
 
-        Call modForms.hideShowForm(Me, frmForm(10), 0, 0)
+        Call modForms.hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
         tmrAlerts.Enabled = False    'Start timer in case a reminder is skipped
         tmrReminders.Enabled = True
         Call HideVisitsConsumptions()

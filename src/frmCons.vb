@@ -16,71 +16,71 @@ Public Class frmCons
         ' frmForm indexes follow the side menu: 1 Home, 2 Patients, 3 Doctors, 4 Pharmacies, 5
         ' Prescriptions, 6 Doctors Visits, 7 Consumptions, 8 Reminders, 9 Insurances, 10 Medical
         ' Tools. The picture and the link for the same section use the same index.
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub lnkMenu02_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu02.LinkClicked
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub lnkMenu03_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu03.LinkClicked
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub lnkMenu04_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu04.LinkClicked
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub lnkMenu05_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu05.LinkClicked
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub lnkMenu06_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu06.LinkClicked
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub lnkMenu07_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu07.LinkClicked
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub lnkMenu08_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu08.LinkClicked
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     Private Sub lnkMenu09_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu09.LinkClicked
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub lnkMenu10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu10.LinkClicked
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub picMenuMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuMain.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub picMenuPatients_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuPatients.Click
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub picMenuDoctors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuDoctors.Click
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub picMenuPharmacies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuPharmacies.Click
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub picMenuPrescriptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuPrescriptions.Click
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub picMenuDoctorVisits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuDoctorVisits.Click
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub picMenuConsumptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub picMenuReminders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     ''' <summary>
     ''' Closing returns to Home rather than ending the program.
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
 
     Private Sub picMenuTools_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuTools.Click
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub picMenuInsurances_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuInsurances.Click
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
 #Region "Extra Function"
 

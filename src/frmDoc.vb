@@ -13,7 +13,7 @@ Public Class frmDoc
     ''' Closing returns to frmForm(1), Home.
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
 
     ''' <summary>

@@ -15,34 +15,34 @@ Public Class frmMain
     End Sub
 
     Private Sub lnkMenu01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu01.LinkClicked
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub lnkMenu02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu02.LinkClicked
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub lnkMenu03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu03.LinkClicked
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub lnkMenu04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu04.LinkClicked
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub lnkMenu05_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu05.LinkClicked
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub lnkMenu06_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu06.LinkClicked
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub lnkMenu07_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu07.LinkClicked
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub lnkMenu08_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu08.LinkClicked
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     Private Sub lnkMenu09_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu09.LinkClicked
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub lnkMenu10_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenu10.LinkClicked
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub lnkExitSolrora_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         End
@@ -89,70 +89,70 @@ Public Class frmMain
         IsPreview = False
     End Sub
     Private Sub picMenuMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuMain.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
     Private Sub picMenuPatients_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPatients.Click
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub picMenuDoctors_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctors.Click
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub picMenuPharmacies_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPharmacies.Click
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub picMenuPrescriptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuPrescriptions.Click
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub picMenuDoctorVisits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctorVisits.Click
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub picMenuConsumptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub picMenuReminders_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     Private Sub picMainMenu_01_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_01.Click
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub picMainMenu_02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_02.Click
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub picMainMenu_03_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_03.Click
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub picMainMenu_04_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_04.Click
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub picMainMenu_05_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_05.Click
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub picMainMenu_06_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_06.Click
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub picMainMenu_07_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMainMenu_07.Click
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     Private Sub lnkMenub_01_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_01.LinkClicked
-        hideShowForm(Me, frmForm(2), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPat), 0, 0)
     End Sub
     Private Sub lnkMenub_02_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_02.LinkClicked
-        hideShowForm(Me, frmForm(3), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDoc), 0, 0)
     End Sub
     Private Sub lnkMenub_03_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_03.LinkClicked
-        hideShowForm(Me, frmForm(4), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPhar), 0, 0)
     End Sub
     Private Sub lnkMenub_04_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_04.LinkClicked
-        hideShowForm(Me, frmForm(5), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmPresc), 0, 0)
     End Sub
     Private Sub lnkMenub_05_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_05.LinkClicked
-        hideShowForm(Me, frmForm(6), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
     Private Sub lnkMenub_06_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_06.LinkClicked
-        hideShowForm(Me, frmForm(7), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub lnkMenub_07_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_07.LinkClicked
-        hideShowForm(Me, frmForm(8), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmReminders), 0, 0)
     End Sub
     ''' <summary>
     ''' The exit button does not end the program here. It opens frmForm(12) instead, and it is the
@@ -162,10 +162,10 @@ Public Class frmMain
         hideShowForm(Me, frmForm(12), 300, 250)
     End Sub
     Private Sub lnkMenub_09_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_09.LinkClicked
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub picMainMenu_09_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMainMenu_09.Click
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     ''' <summary>
     ''' This handler's name says PictureBox1, but its Handles clause binds it to picMenuTools and
@@ -173,16 +173,16 @@ Public Class frmMain
     ''' below. The Handles clauses decide the wiring, not the names.
     ''' </summary>
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuTools.Click
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
     Private Sub lnkMenub_08_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_08.LinkClicked
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub picMainMenu_08_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMainMenu_08.Click
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub picMenuInsurances_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picMenuInsurances.Click
-        hideShowForm(Me, frmForm(9), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmInsur), 0, 0)
     End Sub
     Private Sub lnkMenub_10_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMenub_10.LinkClicked
         hideShowForm(Me, frmForm(13), 0, 0)

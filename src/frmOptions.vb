@@ -15,7 +15,7 @@ Public Class frmOptions
     ''' Closing returns to frmForm(1), the same target as Home.
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        hideShowForm(Me, frmForm(1), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmMain), 0, 0)
     End Sub
 #End Region
 

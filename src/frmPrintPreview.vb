@@ -29,7 +29,7 @@ Public Class frmPrintPreview
     ''' Closing returns to frmForm(10), Medical Tools.
     ''' </summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        hideShowForm(Me, frmForm(10), 0, 0)
+        hideShowForm(Me, frmForm(myForm.frmTools), 0, 0)
     End Sub
 
     ''' <summary>

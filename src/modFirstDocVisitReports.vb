@@ -26,7 +26,7 @@ Public Module modFirstDocVisitReports
             Dim PrintWin As frmPrintPreview
             ' Slot 15 is filled with frmPrintPreview by modForms.LoadForms, so LoadForms must have
             ' run before this.
-            PrintWin = modForms.frmForm(15)
+            PrintWin = modForms.frmForm(FORMS.PRINT_PREVIEW)
             Print_Preview = PrintWin.rtfPrintPreview
             ' Assigning Text replaces any earlier preview content, so every call starts a fresh
             ' report with a header and today's date.

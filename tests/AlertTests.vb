@@ -132,10 +132,10 @@ Public Class AlertTests
     <Fact>
     Public Sub MenuIcons_OpenConsumptionsAndRemindersEach()
         Click(CType(Open(14), frmAlerts).picMenuReminders)
-        Assert.True(frmForm(8).Visible)
-        Assert.False(frmForm(7).Visible)
+        Assert.True(frmForm(myForm.frmReminders).Visible)
+        Assert.False(frmForm(myForm.frmConsump).Visible)
         Click(CType(Open(14), frmAlerts).picMenuConsumptions)
-        Assert.True(frmForm(7).Visible)
+        Assert.True(frmForm(myForm.frmConsump).Visible)
     End Sub
 
     <Fact>

@@ -24,7 +24,7 @@ Public Class HomeTests
     Public Sub LargeLinks_OpenTheScreenOneAhead()
         Dim home As frmMain = Open(1)
         Click(home.lnkMenub_08)
-        Assert.True(frmForm(9).Visible)
+        Assert.True(frmForm(myForm.frmInsur).Visible)
         Assert.False(home.Visible)
     End Sub
 
@@ -45,10 +45,10 @@ Public Class HomeTests
     <Fact>
     Public Sub ShowForm_MakesAClosedWindowAgainInItsSlot_AndPassesOverAnEmptySlot()
         Open(1)
-        frmForm(2).Dispose()
-        ShowForm(frmForm(2))
-        Assert.IsType(Of frmPat)(frmForm(2))
-        Assert.True(frmForm(2).Visible)
+        frmForm(myForm.frmPat).Dispose()
+        ShowForm(frmForm(myForm.frmPat))
+        Assert.IsType(Of frmPat)(frmForm(myForm.frmPat))
+        Assert.True(frmForm(myForm.frmPat).Visible)
         ShowForm(frmForm(20))
         Assert.Null(frmForm(20))
     End Sub

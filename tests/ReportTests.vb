@@ -5,8 +5,8 @@ Public Class ReportTests
     Inherits DataFileTest
 
     Private Function PreviewText() As String
-        Assert.True(frmForm(15).Visible)
-        Return CType(frmForm(15), frmPrintPreview).rtfPrintPreview.Text.Replace(vbCr, "")
+        Assert.True(frmForm(FORMS.PRINT_PREVIEW).Visible)
+        Return CType(frmForm(FORMS.PRINT_PREVIEW), frmPrintPreview).rtfPrintPreview.Text.Replace(vbCr, "")
     End Function
 
     <Fact>

@@ -16,8 +16,8 @@ Public Class StartTests
     <Fact>
     Public Sub Continue_WithEmptyDataFile_ShowsPatients()
         Dim demo = ContinueFromTrial()
-        Assert.IsType(Of frmPat)(frmForm(2))
-        Assert.True(frmForm(2).Visible)
+        Assert.IsType(Of frmPat)(frmForm(myForm.frmPat))
+        Assert.True(frmForm(myForm.frmPat).Visible)
         Assert.False(demo.Visible)
     End Sub
 
@@ -26,7 +26,7 @@ Public Class StartTests
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
         Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr Who')")
         ContinueFromTrial()
-        Assert.True(frmForm(1).Visible)
-        Assert.False(frmForm(2).Visible)
+        Assert.True(frmForm(myForm.frmMain).Visible)
+        Assert.False(frmForm(myForm.frmPat).Visible)
     End Sub
 End Class

@@ -68,8 +68,8 @@ Public MustInherit Class DataFileTest
     ''' Fills frmForm as the trial window's continue link does, then opens slot n as the menus do.
     ''' </summary>
     Protected Function Open(ByVal n As Integer) As Form
-        If frmForm(1) Is Nothing OrElse frmForm(1).IsDisposed Then LoadForms()
-        hideShowForm(frmForm(1), frmForm(n), 0, 0)
+        If frmForm(myForm.frmMain) Is Nothing OrElse frmForm(myForm.frmMain).IsDisposed Then LoadForms()
+        hideShowForm(frmForm(myForm.frmMain), frmForm(n), 0, 0)
         Return frmForm(n)
     End Function
 
