@@ -186,7 +186,7 @@ Public Class frmDiag
 
     End Sub
 
-    Private Sub frmIns_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDiag_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

@@ -99,7 +99,7 @@ Public Class frmDocVis
         Load_PatientsCombo(cmbPatients, -1)
     End Sub
 
-    Private Sub frmCons_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDocVis_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MyEx As Exception
         Try
             Load_PatientsCombo(cmbPatients, -1)

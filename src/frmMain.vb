@@ -196,7 +196,7 @@ Public Class frmMain
     Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         hideShowForm(Me, frmForm(13), 0, 0)
     End Sub
-    Private Sub lhlpHelpnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
+    Private Sub lnkHelp_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkHelp.LinkClicked
         ' The help path is built from Application.StartupPath, as the settings file's is.
         System.Windows.Forms.Help.ShowHelp(Me, Application.StartupPath & "/help/solrora.chm")
     End Sub

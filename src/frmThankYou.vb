@@ -8,7 +8,7 @@ Public Class frmThankYou
 
     End Sub
 
-    Private Sub tmrIntro_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrExit.Tick
+    Private Sub tmrExit_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrExit.Tick
         If tmrExit.Enabled Then
             ' Disabled first so a later tick cannot run the shutdown twice.
             tmrExit.Enabled = False
@@ -24,7 +24,7 @@ Public Class frmThankYou
         End If
     End Sub
 
-    Private Sub frmWelcome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmThankYou_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shutdown follows after the 2500 ms interval.
         tmrExit.Enabled = True
     End Sub

@@ -346,7 +346,7 @@ Module modDatabase
             Return "Unknown"
         End If
     End Function
-    Public Function Get_PatientIDFromRxName(ByVal Rx_ID As Integer) As Integer
+    Public Function Get_PatientIDFromRxID(ByVal Rx_ID As Integer) As Integer
         Dim Rx_Adapter As New System.Data.OleDb.OleDbDataAdapter("Select * From Prescriptions WHERE Prescription_ID = ?;", ConnectionString)
         Rx_Adapter.SelectCommand.Parameters.AddWithValue("@Prescription_ID", Rx_ID)
         Dim RxDrs As New DataSet

@@ -37,7 +37,6 @@ Public Module modReminderPrintouts
             ' from 1.
             Dim dtList(0) As Date
             Dim d As Date
-            d = Nothing
             d = dtFrom
             ' Both ends of the range are included. For example, Mon 1 to Wed 3 fills slots 1 to 3.
             ' If dtFrom is after dtTo, UBound stays 0 and no days are printed.
