@@ -55,9 +55,8 @@ Public Class XmlConvert
         If regex.IsMatch(title) Then
             For Each match In regex.Matches(title)
                 cString = match.Value 'get the running match
-                cEncodedString = cString
                 'convert the match also wrap it with _ and _x00
-                cEncodedString = "_x00" & Hex(uEncoding.GetBytes(cString)(0)).ToString & "_"
+                cEncodedString = "_x00" & Hex(uEncoding.GetBytes(cString)(0)) & "_"
 
                 ' Only the first remaining raw occurrence is replaced on each pass. The matches
                 ' come from the unchanged title, so a character that appears three times is
@@ -69,7 +68,7 @@ Public Class XmlConvert
         ' The title is non-empty here, so index 0 exists.
         cString = Left(title, 1) 'also change first character back to _x00##_ if it is number
         If Char.IsNumber(cString, 0) Then 'only first character is allowed to be changed to _x00##_
-            title = changeCharacter(title, cString, "_x00" & Hex(uEncoding.GetBytes(cString)(0)).ToString & "_", True)
+            title = changeCharacter(title, cString, "_x00" & Hex(uEncoding.GetBytes(cString)(0)) & "_", True)
         End If
 
         Return title
