@@ -5,7 +5,7 @@ Public Class ConsumptionTests
     Public Sub AddEditDelete_ThroughTheLinks()
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
         Sql("INSERT INTO Prescriptions (Patient_ID, Prescription_Name, Prescription_Dosage) VALUES (1, 'Aspirin', '5 mg')")
-        Dim f As frmCons = Open(7)
+        Dim f As frmCons = Open(myForm.frmConsump)
         Click(f.lnkAdd_Consumption)
         Assert.Equal("5 mg", f.txtConsumptionDosage.Text)
         ' The fields start at the current hour, noon as 12 PM.

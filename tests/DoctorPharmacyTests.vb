@@ -17,7 +17,7 @@ Public Class DoctorPharmacyTests
 
     <Fact>
     Public Sub Doctors_UpdateOnEmptyList_StoresAndListsTheDoctor()
-        Dim frm As frmDoc = Open(3)
+        Dim frm As frmDoc = Open(myForm.frmDoc)
         Assert.False(frm.cmbDoctors.Enabled)
         frm.txtDoctorFullName.Text = "Dr Who"
         frm.txtDoctorHospital.Text = "St Mary"
@@ -32,7 +32,7 @@ Public Class DoctorPharmacyTests
     <Fact>
     Public Sub Doctors_EditAndDelete_ActOnTheChosenDoctor()
         Sql("INSERT INTO Doctors (Doctor_FullName, Doctor_Hospital) VALUES ('Dr A', 'H1'), ('Dr B', 'H2')")
-        Dim frm As frmDoc = Open(3)
+        Dim frm As frmDoc = Open(myForm.frmDoc)
         frm.cmbDoctors.SelectedIndex = 1
         Assert.Equal("H2", frm.txtDoctorHospital.Text)
         frm.txtDoctorFullName.Text = "Dr C"
@@ -49,7 +49,7 @@ Public Class DoctorPharmacyTests
     <Fact>
     Public Sub Doctors_Add_ClearsAndInsertsOnUpdate_CancelRestoresTheChosen()
         Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr A')")
-        Dim frm As frmDoc = Open(3)
+        Dim frm As frmDoc = Open(myForm.frmDoc)
         Click(frm.lnkAdd)
         Assert.Equal("", frm.txtDoctorFullName.Text)
         frm.txtDoctorFullName.Text = "Dr X"
@@ -65,7 +65,7 @@ Public Class DoctorPharmacyTests
     <Fact>
     Public Sub Doctors_DataFileGone_UpdateAndDeleteShowTheError()
         Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr A')")
-        Dim frm As frmDoc = Open(3)
+        Dim frm As frmDoc = Open(myForm.frmDoc)
         ConnectionString = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"), "none.mdb")
         Click(frm.lnkUpdate)
         Assert.StartsWith("Status: An error occured - ", frm.lblStatus.Text)
@@ -76,7 +76,7 @@ Public Class DoctorPharmacyTests
 
     <Fact>
     Public Sub Pharmacies_UpdateOnEmptyList_StoresAndListsThePharmacy()
-        Dim frm As frmPhar = Open(4)
+        Dim frm As frmPhar = Open(myForm.frmPhar)
         Assert.False(frm.cmbPharmacies.Enabled)
         frm.txtPharmacyName.Text = "Corner Drugs"
         frm.txtPharmacyPhone.Text = "555"
@@ -90,7 +90,7 @@ Public Class DoctorPharmacyTests
     <Fact>
     Public Sub Pharmacies_EditAndDelete_ActOnTheChosenPharmacy()
         Sql("INSERT INTO Pharmacies (Pharmacy_Name, Pharmacy_Phone) VALUES ('P A', '1'), ('P B', '2')")
-        Dim frm As frmPhar = Open(4)
+        Dim frm As frmPhar = Open(myForm.frmPhar)
         frm.cmbPharmacies.SelectedIndex = 1
         Assert.Equal("2", frm.txtPharmacyPhone.Text)
         frm.txtPharmacyName.Text = "P C"

@@ -5,7 +5,7 @@ Public Class HomeTests
     Public Sub Load_WritesTheFiveSettings_IntoANewOrAnOldFile()
         Dim path = IO.Path.Combine(Application.StartupPath, "msettings.xml")
         IO.File.Delete(path)
-        Open(1)
+        Open(myForm.frmMain)
         Dim old As New XmlConfigFile(path)
         old.WriteString("SETTINGS", "runAtStartup", 3, "True")
         Using home As New frmMain
@@ -22,7 +22,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub LargeLinks_OpenTheScreenOneAhead()
-        Dim home As frmMain = Open(1)
+        Dim home As frmMain = Open(myForm.frmMain)
         Click(home.lnkMenub_08)
         Assert.True(frmForm(myForm.frmInsur).Visible)
         Assert.False(home.Visible)
@@ -31,7 +31,7 @@ Public Class HomeTests
     <Fact>
     Public Sub Hide_PutsTheProgramInTheTray()
         AlertTests.PutIconsBesideHost()
-        Dim home As frmMain = Open(1)
+        Dim home As frmMain = Open(myForm.frmMain)
         Dim alerts As frmAlerts = frmForm(14)
         alerts.tmrReminders.Enabled = False
         frmForm(19).Show()
@@ -44,7 +44,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub ShowForm_MakesAClosedWindowAgainInItsSlot_AndPassesOverAnEmptySlot()
-        Open(1)
+        Open(myForm.frmMain)
         frmForm(myForm.frmPat).Dispose()
         ShowForm(frmForm(myForm.frmPat))
         Assert.IsType(Of frmPat)(frmForm(myForm.frmPat))
@@ -55,7 +55,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub Exit_ShowsTheThankYouWindow_WithItsExitTimerRunning()
-        Dim home As frmMain = Open(1)
+        Dim home As frmMain = Open(myForm.frmMain)
         Raise(home.lnkExitSolrora, "Click")
         Dim bye As frmThankYou = frmForm(12)
         Dim running = bye.tmrExit.Enabled

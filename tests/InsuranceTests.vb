@@ -15,7 +15,7 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub AddEditDelete_ThroughTheLinks()
-        Dim f As frmIns = Open(9)
+        Dim f As frmIns = Open(myForm.frmInsur)
         ' A patient without insurances opens ready to add one.
         f.txtInsuranceName.Text = "Acme"
         Click(f.lnkUpdate)
@@ -44,7 +44,7 @@ Public Class InsuranceTests
     <Fact>
     Public Sub Medicare_RelabelsTheInsuranceFields()
         Sql("INSERT INTO Insurances (Patient_ID, Insurance_Name, Insurance_Primary, Insurance_Medicare, Insurance_Medicaid) VALUES (1, 'Medicare', 0, 1, 0)")
-        Dim f As frmIns = Open(9)
+        Dim f As frmIns = Open(myForm.frmInsur)
         Assert.Equal({"Claim #", "PART A", "PART B"}, {f.lblContract.Text, f.lblGroup.Text, f.lblSubscriber.Text})
         f.chkMedicaid.Checked = True
         Assert.False(f.chkMedicare.Checked)
@@ -63,7 +63,7 @@ Public Class InsuranceTests
         Dim path = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", dir & ":" & path)
         Try
-            Dim f As frmIns = Open(9)
+            Dim f As frmIns = Open(myForm.frmInsur)
             For Each site In {"www.acme.example", "https://www.medicare.gov"}
                 f.txtInsuranceWeb.Text = site
                 Click(f.picSearchMedlinePlusRx)

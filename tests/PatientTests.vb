@@ -3,7 +3,7 @@ Public Class PatientTests
 
     <Fact>
     Public Sub Update_OnEmptyList_AddsPatientAndListsIt()
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         Assert.False(frm.cmbPatients.Enabled)
         frm.txtPatientName.Text = "Ann Lee"
         frm.txtPatientSocSecNum.Text = "123"
@@ -21,7 +21,7 @@ Public Class PatientTests
     <Fact>
     Public Sub Update_And_Delete_ActOnTheChosenPatient()
         Sql("INSERT INTO Patients (Patient_FullName, Patient_Phone) VALUES ('Ann Lee', '1'), ('Bob Ray', '2')")
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         frm.cmbPatients.SelectedIndex = 1
         Assert.Equal("2", frm.txtPatientPhone.Text)
         frm.txtPatientPhone.Text = "22"
@@ -38,7 +38,7 @@ Public Class PatientTests
     <Fact>
     Public Sub Add_InsertsBesideTheChosenPatient_AndCancelDropsTheEntry()
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee')")
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         Click(frm.lnkAdd)
         Assert.False(frm.cmbPatients.Enabled)
         frm.txtPatientName.Text = "Cy Day"
@@ -56,7 +56,7 @@ Public Class PatientTests
     <Fact>
     Public Sub Diagnosis_HandsTheChosenPatientToDiag()
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee'), ('Bob Ray')")
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         frm.cmbPatients.SelectedIndex = 1
         Click(frm.lnkDiagnosis)
         Dim diag As frmDiag = frmForm(16)
@@ -67,7 +67,7 @@ Public Class PatientTests
 
     <Fact>
     Public Sub Diagnosis_WithNoPatientChosen_DoesNothing()
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         Click(frm.lnkDiagnosis)
         Assert.True(frm.Visible)
         Assert.False(frmForm(16).Visible)
@@ -75,7 +75,7 @@ Public Class PatientTests
 
     <Fact>
     Public Sub Update_WhenTheSaveFails_ShowsTheError()
-        Dim frm As frmPat = Open(2)
+        Dim frm As frmPat = Open(myForm.frmPat)
         ConnectionString = IO.Path.Combine(IO.Path.GetTempPath(), "solrora-missing", "Solrora.mdb")
         Click(frm.lnkUpdate)
         Assert.StartsWith("Status: An error occured - ", frm.lblStatus.Text)

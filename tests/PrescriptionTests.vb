@@ -3,7 +3,7 @@ Public Class PrescriptionTests
 
     Private Function OpenRx() As frmRx
         Sql("INSERT INTO Patients (Patient_FullName) VALUES ('Ann Lee'), ('Bob Ray')")
-        Return Open(5)
+        Return Open(myForm.frmPresc)
     End Function
 
     <Fact>

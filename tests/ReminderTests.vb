@@ -18,7 +18,7 @@ Public Class ReminderTests
 
     <Fact>
     Public Sub Add_StoresRowAndListsIt()
-        Dim frm As frmRem = Open(8)
+        Dim frm As frmRem = Open(myForm.frmReminders)
         Click(frm.lnkAdd_Reminder)
         SetTime(frm, "8", "30", False)
         frm.chkMon.Checked = True
@@ -38,7 +38,7 @@ Public Class ReminderTests
     <Fact>
     Public Sub ChosenReminder_FillsFields_UpdatesAndRemoves()
         Sql("INSERT INTO Reminders (Patient_ID, Prescription_ID, Reminder_Time, Reminder_Active, Reminder_Sun, Reminder_Mon, Reminder_Tue, Reminder_Wed, Reminder_Thur, Reminder_Fri, Reminder_Sat) VALUES (1, 1, '1899-12-30 12:05:00', 1, 0, 1, 0, 0, 0, 0, 1)")
-        Dim frm As frmRem = Open(8)
+        Dim frm As frmRem = Open(myForm.frmReminders)
         Assert.Equal({"12", "05", "PM"}, {frm.txtHour.Text, frm.txtMinute.Text, frm.cmbAMPM.Text})
         Assert.True(frm.chkMon.Checked And frm.chkSat.Checked And frm.chkActive.Checked)
         Assert.False(frm.chkSun.Checked Or frm.chkWed.Checked)
@@ -57,7 +57,7 @@ Public Class ReminderTests
 
     <Fact>
     Public Sub Expiration_FindsActiveReminderForTodayOnly()
-        Dim frm As frmRem = Open(8)
+        Dim frm As frmRem = Open(myForm.frmReminders)
         Dim today = {frm.chkSun, frm.chkMon, frm.chkTue, frm.chkWed, frm.chkThu, frm.chkFri, frm.chkSat}(Now.DayOfWeek)
         Click(frm.lnkAdd_Reminder)
         SetTime(frm, "12", "00", False)

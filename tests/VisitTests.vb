@@ -8,7 +8,7 @@ Public Class VisitTests
 
     <Fact>
     Public Sub AddEditDelete_ThroughTheLinks()
-        Dim f As frmDocVis = Open(6)
+        Dim f As frmDocVis = Open(myForm.frmDocVis)
         Click(f.lnkAdd_Visit)
         ' The fields start at the current hour, noon as 12 PM.
         Assert.Equal(Now.Hour, CDate(f.txtHour.Text & ":00 " & f.cmbAMPM.Text).Hour)
@@ -36,7 +36,7 @@ Public Class VisitTests
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Try
-            Dim f As frmDocVis = Open(6)
+            Dim f As frmDocVis = Open(myForm.frmDocVis)
             Click(f.lnkAdd_Visit)
             f.dtmVisitationDate.Value = #3/4/2027#
             Click(f.lnkUpdate_Visit)
@@ -51,7 +51,7 @@ Public Class VisitTests
         For Each day In {Now.Date.AddDays(-1), Now.Date}
             Sql("INSERT INTO Doctor_Visits (Patient_ID, Doctor_ID, DoctorVisit_Date, DoctorVisit_Time, DoctorVisit_Reminder) VALUES (1, 1, ?, ?, 1)", day, Date.FromOADate(0))
         Next
-        Dim f As frmDocVis = Open(6)
+        Dim f As frmDocVis = Open(myForm.frmDocVis)
         Assert.Equal(1, f.lstVisitations.Items.Count)
         Click(f.lnkShowAll)
         Assert.Equal(2, f.lstVisitations.Items.Count)
@@ -62,7 +62,7 @@ Public Class VisitTests
     <Fact>
     Public Sub NewVisitUnticked_HasNoReminder_AndUpdateStoresTheChosenDoctor()
         Sql("INSERT INTO Doctors (Doctor_FullName) VALUES ('Dr Cole')")
-        Dim f As frmDocVis = Open(6)
+        Dim f As frmDocVis = Open(myForm.frmDocVis)
         Click(f.lnkAdd_Visit)
         f.cmbDoctors.SelectedValue = 1L
         f.chkRemidner.Checked = False
