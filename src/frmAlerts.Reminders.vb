@@ -65,7 +65,7 @@ Partial Public Class frmAlerts
     Private Sub picMenuDoctorVisits_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuDoctorVisits.Click
         hideShowForm(Me, frmForm(myForm.frmDocVis), 0, 0)
     End Sub
-    Private Sub picMenuConsumption_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
+    Private Sub picMenuConsumptions_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuConsumptions.Click
         hideShowForm(Me, frmForm(myForm.frmConsump), 0, 0)
     End Sub
     Private Sub picMenuReminders_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picMenuReminders.Click
@@ -525,7 +525,6 @@ Partial Public Class frmAlerts
             daConsumption.Fill(dsConsumption, "Consumptions")
 
             Dim drConsumption As DataRow = dsConsumption.Tables("Consumptions").NewRow
-            Dim xTime As Date = Nothing
             drConsumption("Consumption_Dosage") = txtConsumptionDosage.Text & ""
             drConsumption("Consumption_Quantity") = CDbl(txtConsumptionQuantity.Text) + 0
             ' CDate parses text built from the hour, minute and AM/PM fields, for example
@@ -633,7 +632,6 @@ Partial Public Class frmAlerts
         Dim dsReminders As DataSet
 
 
-        Dim xCurr As Date = Nothing
         Dim xRem As Date
         Dim xNow As Date = Nothing
         xNow = Now
@@ -670,7 +668,6 @@ Partial Public Class frmAlerts
         End Select
 
         daReminders.Fill(dsReminders, "Reminders")
-        xRem = Nothing
         For Each drReminder In dsReminders.Tables("Reminders").Rows
             ' Now is read again for each row so that each comparison uses the current time
             ' even if the per-row queries take a while.

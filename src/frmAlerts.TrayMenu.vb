@@ -31,7 +31,6 @@ Partial Public Class frmAlerts
             If IsDBNull(muhDataSet.Tables("Doctor_Visits").Rows(0).Item("Reminder_Time")) Then
                 'check to see if the reminder time value is empty
                 'returns the visit_id
-                Rem_Time = Now
                 Return muhDataSet.Tables("Doctor_Visits").Rows(0).Item("DoctorVisit_ID") + 0
             Else
                 'get data from table
@@ -41,7 +40,6 @@ Partial Public Class frmAlerts
                 'check each minute until it passes
                 'returns the visit_id
                 If Now.Hour > Doc_Time.Hour Or Now.Hour = Doc_Time.Hour And Now.Minute >= Doc_Time.Minute Then
-                    Rem_Time = Now
                     Return muhDataSet.Tables("Doctor_Visits").Rows(0).Item("DoctorVisit_ID") + 0
                 Else
                     'hide all

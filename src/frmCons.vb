@@ -128,7 +128,6 @@ Public Class frmCons
         txtConsumptionQuantity.Text = 1
 
         Dim Currentdate As DateTime
-        Currentdate = New DateTime()
         Dim Currenthour, Currentminute As Integer
         Currentdate = Now
         Currenthour = Currentdate.Hour
@@ -193,7 +192,6 @@ Public Class frmCons
             txtConsumptionQuantity.Text = 1
 
             Dim Currentdate As DateTime
-            Currentdate = New DateTime()
             Dim Currenthour, Currentminute As Integer
             Currentdate = Now
             Currenthour = Currentdate.Hour
@@ -316,7 +314,6 @@ Public Class frmCons
         txtConsumptionQuantity.Text = 1
 
         Dim Currentdate As DateTime
-        Currentdate = New DateTime()
         Dim Currenthour, Currentminute As Integer
         Currentdate = Now
         Currenthour = Currentdate.Hour + 0
@@ -406,7 +403,6 @@ Public Class frmCons
                         dtmConsumptionDate.Value = MyDataRow.Item("Consumption_Date")
 
                         Dim Currentdate As DateTime
-                        Currentdate = New DateTime()
                         Currentdate = CDate(MyDataRow.Item("Consumption_Time"))
 
                         ' For example, a stored 15:05 shows hour 3 and PM.
